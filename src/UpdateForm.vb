@@ -1,0 +1,200 @@
+Public Class UpdateForm
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            If frmProxy.CheckBox1.Checked = False Then
+                Dim isAsysnCall As Boolean
+                Dim strAddress As String
+                Dim WebPath As String
+                Label1.Text = "Поиск сервера..."
+                strAddress = "http://updates.example/update.ini"
+
+                WebPath = "http://updates.example/setup.exe"
+                Dim Str2 As String
+                Str2 = WebClient1.DownloadString(strAddress)
+                Me.Enabled = True
+                If Str2 = "" Then
+                    MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
+                    Exit Sub
+                End If
+
+                Dim url As New Uri(WebPath)
+                Label1.Text = "Запрос потверждения!"
+                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                    Label1.Text = "Соединение с сервером..."
+                    Try
+                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        isAsysnCall = True
+                        Label1.Text = "Идет загрузка... ждите..."
+                    Catch urlFormatEx As UriFormatException
+                        MessageBox.Show(urlFormatEx.Message, "Ошибка!")
+                        Label1.Text = urlFormatEx.ToString
+                    End Try
+                Else
+                    Label1.Text = "Обновление не завершено!"
+                End If
+
+            End If
+
+            If frmProxy.CheckBox1.Checked = True Then
+                Dim isAsysnCall As Boolean
+                Dim strAddress As String
+                Dim WebPath As String
+                Label1.Text = "Поиск сервера..."
+                strAddress = "http://updates.example/update.ini"
+
+                WebPath = "http://updates.example/setup.exe"
+                Dim Str2 As String
+                Dim PORTINT = CInt(frmProxy.TextBox2.Text)
+                Dim wCred As New System.Net.NetworkCredential
+                Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
+                Dim sSERVER = frmProxy.TextBox1.Text
+                Dim sPORT = CInt(frmProxy.TextBox2.Text)
+                wCred.Domain = sSERVER & ":" & frmProxy.TextBox2.Text
+                wCred.UserName = frmProxy.txtLogin.Text
+                wCred.Password = frmProxy.txtPassword.Text
+                WebClient1.Proxy = wProxy
+                WebClient1.Proxy.Credentials = wCred
+                Str2 = WebClient1.DownloadString(strAddress)
+                If Str2 = "" Then
+                    MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
+                    Exit Sub
+                End If
+
+                Dim url As New Uri(WebPath)
+                Label1.Text = "Запрос потверждения!"
+                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                    Label1.Text = "Соединение с сервером..."
+                    Try
+                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        isAsysnCall = True
+                        Label1.Text = "Идет загрузка... ждите..."
+                    Catch urlFormatEx As UriFormatException
+                        MessageBox.Show(urlFormatEx.Message, "Ошибка!")
+                    End Try
+                Else
+                    Label1.Text = "Обновление не завершено!"
+                End If
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Ошибка!")
+            Label1.Text = "Обновление не завершено!"
+        End Try
+
+    End Sub
+
+    Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
+        Label1.Text = "Загрузка завершена!"
+        ProgressBar1.Value = 0
+    End Sub
+
+    Private Sub WebClient1_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WebClient1.DownloadProgressChanged
+        Button1.Enabled = False
+        ProgressBar1.Value = e.ProgressPercentage
+        Dim byteNow As Double
+        byteNow = Int(e.BytesReceived / 1024)
+        Dim byteTotal As Double
+
+        byteTotal = Int(e.TotalBytesToReceive / 1024)
+
+        lbStatus.Text = "Идет загрузка программы ждите... Загружено " & byteNow.ToString & " Кб. из " & byteTotal.ToString & " Кб."
+
+        Me.Text = "Состояние загрузки: " & e.ProgressPercentage.ToString & "%"
+        If ProgressBar1.Value = 100 Then
+            Label1.Text = "Завершено! Запуск установки..."
+            Shell("c:\gallerensetup.exe", AppWinStyle.MinimizedFocus, False)
+            End
+        End If
+    End Sub
+
+    Private Sub UpdateForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WebClient1.CancelAsync()
+        Me.Dispose()
+    End Sub
+
+    Private Sub UpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            If frmProxy.CheckBox1.Checked = False Then
+                Dim isAsysnCall As Boolean
+                Dim strAddress As String
+                Dim WebPath As String
+                Label1.Text = "Поиск сервера..."
+                strAddress = "http://updates.example/update.ini"
+
+                WebPath = "http://updates.example/setup.exe"
+                Dim Str2 As String
+                Str2 = WebClient1.DownloadString(strAddress)
+                Me.Enabled = True
+                If Str2 = "" Then
+                    MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
+                    Exit Sub
+                End If
+
+                Dim url As New Uri(WebPath)
+                Label1.Text = "Запрос потверждения!"
+                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                    Label1.Text = "Соединение с сервером..."
+                    Try
+                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        isAsysnCall = True
+                        Label1.Text = "Идет загрузка... ждите..."
+                    Catch urlFormatEx As UriFormatException
+                        MessageBox.Show(urlFormatEx.Message, "Ошибка!")
+                        Label1.Text = urlFormatEx.ToString
+                    End Try
+                Else
+                    Label1.Text = "Обновление не завершено!"
+                End If
+
+            End If
+
+            If frmProxy.CheckBox1.Checked = True Then
+                Dim isAsysnCall As Boolean
+                Dim strAddress As String
+                Dim WebPath As String
+                Label1.Text = "Поиск сервера..."
+                strAddress = "http://updates.example/update.ini"
+
+                WebPath = "http://updates.example/setup.exe"
+                Dim Str2 As String
+                Dim PORTINT = CInt(frmProxy.TextBox2.Text)
+                Dim wCred As New System.Net.NetworkCredential
+                Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
+                Dim sSERVER = frmProxy.TextBox1.Text
+                Dim sPORT = CInt(frmProxy.TextBox2.Text)
+                wCred.Domain = sSERVER & ":" & frmProxy.TextBox2.Text
+                wCred.UserName = frmProxy.txtLogin.Text
+                wCred.Password = frmProxy.txtPassword.Text
+                WebClient1.Proxy = wProxy
+                WebClient1.Proxy.Credentials = wCred
+                Str2 = WebClient1.DownloadString(strAddress)
+                If Str2 = "" Then
+                    MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
+                    Exit Sub
+                End If
+
+                Dim url As New Uri(WebPath)
+                Label1.Text = "Запрос потверждения!"
+                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                    Label1.Text = "Соединение с сервером..."
+                    Try
+                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        isAsysnCall = True
+                        Label1.Text = "Идет загрузка... ждите..."
+                    Catch urlFormatEx As UriFormatException
+                        MessageBox.Show(urlFormatEx.Message, "Ошибка!")
+                    End Try
+                Else
+                    Label1.Text = "Обновление не завершено!"
+                End If
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Ошибка!")
+            Label1.Text = "Обновление не завершено!"
+        End Try
+
+    End Sub
+End Class

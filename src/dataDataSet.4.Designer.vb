@@ -1,0 +1,516 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dataDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class БиологияDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As dataDataSet = New dataDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "БиологияDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnДанные As Global.System.Data.DataColumn
+        
+        Private columnНазвание As Global.System.Data.DataColumn
+        
+        Private columnРазмер As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Восточные учения, эзотерика, теософия, оккультизм, каббалистика"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ДанныеColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnДанные
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property НазваниеColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnНазвание
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property РазмерColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnРазмер
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow
+            Get
+                Return CType(Me.Rows(index),_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+            End Get
+        End Property
+        
+        Public Event _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChanging As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEventHandler
+        
+        Public Event _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChanged As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEventHandler
+        
+        Public Event _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeleting As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEventHandler
+        
+        Public Event _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeleted As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Add_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow(ByVal row As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Add_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow(ByVal Данные As String, ByVal Название As String, ByVal Размер As String) As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow
+            Dim row_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow = CType(Me.NewRow,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+            Dim columnValuesArray() As Object = New Object() {Данные, Название, Размер}
+            row_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow.ItemArray = columnValuesArray
+            Me.Rows.Add(row_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+            Return row_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаDataTable = CType(MyBase.Clone,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnДанные = MyBase.Columns("Данные")
+            Me.columnНазвание = MyBase.Columns("Название")
+            Me.columnРазмер = MyBase.Columns("Размер")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnДанные = New Global.System.Data.DataColumn("Данные", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnДанные)
+            Me.columnНазвание = New Global.System.Data.DataColumn("Название", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnНазвание)
+            Me.columnРазмер = New Global.System.Data.DataColumn("Размер", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnРазмер)
+            Me.columnДанные.MaxLength = 255
+            Me.columnНазвание.MaxLength = 255
+            Me.columnРазмер.MaxLength = 255
+            Me.ExtendedProperties.Add("Generator_TableVarName", "_tableВосточные_учения__эзотерика__теософия__оккультизм__каббалистик"& _
+                    "а")
+            Me.ExtendedProperties.Add("Generator_UserTableName", "Восточные учения, эзотерика, теософия, оккультизм, каббалистика")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function New_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow() As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow
+            Return CType(Me.NewRow,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me._Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangedEvent) Is Nothing) Then
+                RaiseEvent _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChanged(Me, New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEvent(CType(e.Row,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me._Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangingEvent) Is Nothing) Then
+                RaiseEvent _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChanging(Me, New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEvent(CType(e.Row,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me._Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeletedEvent) Is Nothing) Then
+                RaiseEvent _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeleted(Me, New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEvent(CType(e.Row,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me._Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeletingEvent) Is Nothing) Then
+                RaiseEvent _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowDeleting(Me, New _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRowChangeEvent(CType(e.Row,_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Remove_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow(ByVal row As _Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As dataDataSet = New dataDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "_Восточные_учения__эзотерика__теософия__оккультизм__каббалистикаDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class Исторический_разделDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnДанные As Global.System.Data.DataColumn
+        
+        Private columnНазвание As Global.System.Data.DataColumn
+        
+        Private columnРазмер As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Исторический раздел"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ДанныеColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnДанные
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property НазваниеColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnНазвание
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property РазмерColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnРазмер
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Исторический_разделRow
+            Get
+                Return CType(Me.Rows(index),Исторический_разделRow)
+            End Get
+        End Property
+        
+        Public Event Исторический_разделRowChanging As Исторический_разделRowChangeEventHandler
+        
+        Public Event Исторический_разделRowChanged As Исторический_разделRowChangeEventHandler
+        
+        Public Event Исторический_разделRowDeleting As Исторический_разделRowChangeEventHandler
+        
+        Public Event Исторический_разделRowDeleted As Исторический_разделRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddИсторический_разделRow(ByVal row As Исторический_разделRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddИсторический_разделRow(ByVal Данные As String, ByVal Название As String, ByVal Размер As String) As Исторический_разделRow
+            Dim rowИсторический_разделRow As Исторический_разделRow = CType(Me.NewRow,Исторический_разделRow)
+            Dim columnValuesArray() As Object = New Object() {Данные, Название, Размер}
+            rowИсторический_разделRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowИсторический_разделRow)
+            Return rowИсторический_разделRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Исторический_разделDataTable = CType(MyBase.Clone,Исторический_разделDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Исторический_разделDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnДанные = MyBase.Columns("Данные")
+            Me.columnНазвание = MyBase.Columns("Название")
+            Me.columnРазмер = MyBase.Columns("Размер")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnДанные = New Global.System.Data.DataColumn("Данные", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnДанные)
+            Me.columnНазвание = New Global.System.Data.DataColumn("Название", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnНазвание)
+            Me.columnРазмер = New Global.System.Data.DataColumn("Размер", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnРазмер)
+            Me.columnДанные.MaxLength = 255
+            Me.columnНазвание.MaxLength = 255
+            Me.columnРазмер.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewИсторический_разделRow() As Исторический_разделRow
+            Return CType(Me.NewRow,Исторический_разделRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Исторический_разделRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Исторический_разделRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.Исторический_разделRowChangedEvent) Is Nothing) Then
+                RaiseEvent Исторический_разделRowChanged(Me, New Исторический_разделRowChangeEvent(CType(e.Row,Исторический_разделRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.Исторический_разделRowChangingEvent) Is Nothing) Then
+                RaiseEvent Исторический_разделRowChanging(Me, New Исторический_разделRowChangeEvent(CType(e.Row,Исторический_разделRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class
