@@ -328,6 +328,10 @@ Public Class MainForm
             Me.DataGridView1.Columns(2).Visible = True
             Me.DataGridView1.Visible = True
         End If
+        ' Mono's grid keeps the field positions of the first table it was bound to. Binding it
+        ' again makes its columns find Данные, Название and Размер in the table just chosen.
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.DataSource = Me.DataDataSetBindingSource
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -523,12 +527,15 @@ Public Class MainForm
                 value2 = Me.txtSearch.Text.ToLower
                 If value.Contains(value2) Then
                     DataGridView1.Rows(count).Visible = True
+                    ' A bound grid can't hide the row at the currency position, so the position
+                    ' follows the matches; with no match the last row keeps it and stays shown.
+                    DataDataSetBindingSource.Position = count
                     If value.Contains(value2) Then
                         itog = 1
                     Else
                         itog = -1
                     End If
-                Else
+                ElseIf count <> DataDataSetBindingSource.Position Then
                     DataGridView1.Rows(count).Visible = False
                 End If
                 zapis += 1

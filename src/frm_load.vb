@@ -1,0 +1,6 @@
+''' <summary>
+''' The small "please wait" window. banner shows it inside itself while the banner page loads.
+''' </summary>
+Public Class frm_load
+
+End Class

@@ -1,0 +1,66 @@
+Imports System.Reflection
+Imports GalleRen
+
+''' <summary>
+''' Base of the tests that drive GalleRen's forms in this process, on one STA thread. Each test
+''' starts from the main window freshly created, with Timer2's minute-long checks held back, with
+''' no download queue and no proxy settings, as on a first start.
+''' </summary>
+<Apartment(Threading.ApartmentState.STA)>
+Public MustInherit Class FormsTest
+
+    Protected ReadOnly Folder As String = Application.StartupPath
+
+    <SetUp()> Public Sub OpenMainWindow()
+        For Each name As String In {"DownloadList.opt", "exportlinks.txt", "OptionProxy.dat", "reg.txt"}
+            File.Delete(Path.Combine(Folder, name))
+        Next
+        File.WriteAllText(Path.Combine(Folder, "DownloadList.opt"), "")
+        If Directory.Exists(Path.Combine(Folder, "MyDownloads")) Then Directory.Delete(Path.Combine(Folder, "MyDownloads"), True)
+        Ui.Answer()
+        Main = GalleRen.My.Forms.MainForm
+        Main.Timer2.Enabled = False
+        Main.Show()
+        Application.DoEvents()
+    End Sub
+
+    <TearDown()> Public Sub CloseForms()
+        Ui.Answer()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            form.Dispose()
+        Next
+        GalleRen.My.Forms.MainForm = Nothing
+        GalleRen.My.Forms.frmProxy = Nothing
+        GalleRen.My.Forms.frmDownloader = Nothing
+        GalleRen.My.Forms.frmFind = Nothing
+        GalleRen.My.Forms.frmNew = Nothing
+        GalleRen.My.Forms.frmNewLibKoob = Nothing
+        GalleRen.My.Forms.UpdateForm = Nothing
+    End Sub
+
+    Protected Main As MainForm
+
+    ''' <summary>Chooses a section in the section list, as picking it from the list does.</summary>
+    Protected Sub ChooseSection(ByVal name As String)
+        Main.ToolStripComboBox1.Text = name
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' A mouse click on a cell, in the order Mono's grid handles it: the cell becomes current, CellClick
+    ''' is raised, the clicked cell is left as the only one selected, and Click is raised.
+    ''' </summary>
+    Protected Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row))
+        grid.ClearSelection()
+        grid.CurrentCell.Selected = True
+        Raise(grid, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Calls a control's protected On... method, as the framework does for user input.</summary>
+    Protected Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(target, New Object() {e})
+    End Sub
+
+End Class

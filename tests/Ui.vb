@@ -1,0 +1,53 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the forms as a user would, on the test thread: answers the modal message boxes and file
+''' dialogs that the code opens (they never hang a test), keeps what each message box said, and
+''' pumps the message loop while waiting for an outcome.
+''' </summary>
+Friend Module Ui
+
+    ''' <summary>Each entry answers one dialog: a DialogResult, or a path to type into a file dialog.</summary>
+    Private ReadOnly answers As New Queue(Of Object)
+    ''' <summary>Each message box shown: its caption, a "|" and its text.</summary>
+    Public ReadOnly Said As New List(Of String)
+    Private WithEvents watcher As New Timer With {.Interval = 50}
+
+    Public Sub Answer(ByVal ParamArray replies() As Object)
+        answers.Clear()
+        Said.Clear()
+        For Each reply As Object In replies
+            answers.Enqueue(reply)
+        Next
+        watcher.Start()
+    End Sub
+
+    Private Sub watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
+        For Each form As Form In Application.OpenForms
+            If form.Modal AndAlso form.Visible Then
+                Dim reply As Object = If(answers.Count > 0, answers.Dequeue(), DialogResult.Cancel)
+                If TypeOf reply Is String Then
+                    Dim controls As Control() = form.Controls.Cast(Of Control)().ToArray()
+                    controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(reply)
+                    controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                Else
+                    Dim text As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    Said.Add(form.Text & "|" & If(text Is Nothing, "", CStr(text.GetValue(form))))
+                    form.DialogResult = CType(reply, DialogResult)
+                End If
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Pumps the message loop until the condition holds, failing after the timeout.</summary>
+    Public Sub WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        Do Until condition()
+            If Date.Now > deadline Then Assert.Fail("Timed out waiting")
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+End Module
