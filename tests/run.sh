@@ -8,7 +8,7 @@ out="$PWD/tests/bin/Debug/net48"
 . stubs/standins.sh "$out"
 cd "$out"
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono nunit3-console.exe GalleRen.Tests.dll --inprocess --noresult "$@" | tee console.log
+xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'openbox & exec mono nunit3-console.exe GalleRen.Tests.exe --inprocess --noresult "$@"' tests "$@" | tee console.log
 status=${PIPESTATUS[0]}
 summary=$(grep -m1 "Test Count:" console.log)
 passed=$(sed -n 's/.*Passed: \([0-9]*\).*/\1/p' <<< "$summary")

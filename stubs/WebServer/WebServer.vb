@@ -43,6 +43,7 @@ Module WebServer
             Using client
                 Dim stream As NetworkStream = client.GetStream()
                 Dim head As String() = ReadHead(stream).Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+                If head.Length = 0 Then Return
                 Dim request As String() = head(0).Split(" "c)
                 Dim headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
                 For Each line As String In head
