@@ -51,8 +51,8 @@ Public Class frmDownloader
 
         ' Any row whose name equals the file's first line is dropped. That first line is the one
         ' the load loop skips.
+        Dim dsr As New StreamReader(Application.StartupPath & "\DownloadList.opt")
         Try
-            Dim dsr As New StreamReader(Application.StartupPath & "\DownloadList.opt")
             Dim aline As String
             aline = dsr.ReadLine
             Dim i As Integer
@@ -61,9 +61,11 @@ Public Class frmDownloader
                     FileList.Items.Item(i).Remove()
                 End If
             Next
-            dsr.Close()
         Catch ex As Exception
         End Try
+        ' The loop above always ends by its exception, so the file is closed here, where the
+        ' delete button's rewrite can open it again.
+        dsr.Close()
 
     End Sub
 

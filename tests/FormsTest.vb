@@ -40,6 +40,19 @@ Public MustInherit Class FormsTest
 
     Protected Main As MainForm
 
+    ''' <summary>The bytes that the web stand-in serves for an address.</summary>
+    Protected Function Served(ByVal address As String) As Byte()
+        Dim link As New Uri(address)
+        Return File.ReadAllBytes(Path.Combine(Folder, "../../../../stubs/web", link.Host & Uri.UnescapeDataString(link.AbsolutePath)))
+    End Function
+
+    ''' <summary>Points the proxy settings at a port of this machine, and switches them on.</summary>
+    Protected Shared Sub UseProxy(ByVal port As Integer)
+        GalleRen.My.Forms.frmProxy.TextBox1.Text = "127.0.0.1"
+        GalleRen.My.Forms.frmProxy.TextBox2.Text = port.ToString()
+        GalleRen.My.Forms.frmProxy.CheckBox1.Checked = True
+    End Sub
+
     ''' <summary>Chooses a section in the section list, as picking it from the list does.</summary>
     Protected Sub ChooseSection(ByVal name As String)
         Main.ToolStripComboBox1.Text = name
@@ -56,6 +69,15 @@ Public MustInherit Class FormsTest
         grid.ClearSelection()
         grid.CurrentCell.Selected = True
         Raise(grid, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' A click on a row's header: Mono's grid leaves only the clicked cell selected after a click
+    ''' in a cell, so a whole row is selected this way before its context menu is used.
+    ''' </summary>
+    Protected Shared Sub SelectRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        grid.Rows(row).Selected = True
     End Sub
 
     ''' <summary>Calls a control's protected On... method, as the framework does for user input.</summary>

@@ -1,0 +1,88 @@
+Imports System.Net
+Imports System.Net.Sockets
+
+''' <summary>Issue: books download directly, through the proxy, and through the download queue.</summary>
+Public Class DownloadTests
+    Inherits FormsTest
+
+    Private Function SavePath(ByVal name As String) As String
+        Dim saved As String = Path.Combine(Folder, name)
+        File.Delete(saved)
+        Return saved
+    End Function
+
+    <Test()> Public Sub DownloadCellAsksSavesAndDownloads()
+        ChooseSection("Химия")
+        Dim saved As String = SavePath("Общая химия.rar")
+        Ui.Answer(DialogResult.Yes, saved)
+        ClickCell(Main.DataGridView1, 0, 3)
+        Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка завершена!")
+        Assert.That(Ui.Said, Iz.EqualTo({"Запрос!|Загрузить файл: Общая химия.rar?"}))
+        Assert.That(File.ReadAllBytes(saved), Iz.EqualTo(Served("http://reader-app.example/books/24/1.rar")))
+        Assert.That(Main.DataGridView1.Enabled And Not Main.ProgressBar1.Visible And Not Main.ToolStripButton1.Visible)
+    End Sub
+
+    <Test()> Public Sub ClickElsewhereInTheRowDoesNotDownload()
+        ChooseSection("Химия")
+        ClickCell(Main.DataGridView1, 0, 1)
+        Assert.That(Main.StatusLabel.Text, Iz.EqualTo("01 Общая химия"))
+        Assert.That(Ui.Said, Iz.Empty)
+    End Sub
+
+    <Test()> Public Sub DoubleClickDownloadsThroughTheProxy()
+        UseProxy(8080)
+        ChooseSection("Электронная библиотека фантастики")
+        Dim saved As String = SavePath("Солярис.rar")
+        Ui.Answer(DialogResult.Yes, saved)
+        Main.DataGridView1.CurrentCell = Main.DataGridView1.Rows(0).Cells(1)
+        Raise(Main.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка завершена!")
+        Assert.That(Ui.Said, Iz.EqualTo({"Запрос!|Загрузить файл: 01 Солярис?"}))
+        Assert.That(File.ReadAllBytes(saved), Iz.EqualTo(Served("http://library.example/fantastika/1.zip")))
+        Assert.That(Main.WebClient.ResponseHeaders("Via"), Does.Contain("stand-in-proxy"))
+    End Sub
+
+    <Test()> Public Sub AnsweringNoOrCancellingTheDialogCancels()
+        ChooseSection("Химия")
+        SelectRow(Main.DataGridView1, 1)
+        Ui.Answer(DialogResult.No)
+        Main.СкачатьКнигуToolStripMenuItem.PerformClick()
+        Assert.That(Main.StatusLabel.Text, Iz.EqualTo("Отменено!"))
+        Ui.Answer(DialogResult.Yes, DialogResult.Cancel)
+        Main.СкачатьКнигуToolStripMenuItem.PerformClick()
+        Assert.That(Main.StatusLabel.Text, Iz.EqualTo("Отменено!"))
+        Assert.That(Main.DataGridView1.Enabled)
+    End Sub
+
+    <Test()> Public Sub FailedConnectionSaysTheDownloadDidNotFinish()
+        Dim closed As New TcpListener(IPAddress.Loopback, 0)
+        closed.Start()
+        Dim port As Integer = CType(closed.LocalEndpoint, IPEndPoint).Port
+        closed.Stop()
+        UseProxy(port)
+        ChooseSection("Химия")
+        Ui.Answer(DialogResult.Yes, SavePath("Общая химия.rar"), DialogResult.OK)
+        ClickCell(Main.DataGridView1, 0, 3)
+        Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка не завершена!")
+        Assert.That(Ui.Said(1), Does.StartWith("Ошибка!|Загрузка не завершена: "))
+        Assert.That(Main.DataGridView1.Enabled)
+    End Sub
+
+    <Test()> Public Sub CancelStopsARunningDownload()
+        Dim silent As New TcpListener(IPAddress.Loopback, 0)
+        silent.Start()
+        Try
+            UseProxy(CType(silent.LocalEndpoint, IPEndPoint).Port)
+            ChooseSection("Химия")
+            Ui.Answer(DialogResult.Yes, SavePath("Общая химия.rar"), DialogResult.OK)
+            ClickCell(Main.DataGridView1, 0, 3)
+            Assert.That(Main.ToolStripButton1.Visible, "the cancel button shows")
+            Main.ToolStripButton1.PerformClick()
+            Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка не завершена!")
+            Assert.That(Main.ToolStripButton1.Visible, Iz.False)
+        Finally
+            silent.Stop()
+        End Try
+    End Sub
+
+End Class
