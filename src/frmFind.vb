@@ -13,6 +13,7 @@ Public Class frmFind
     Dim filename As String
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         Me.DataGridView1.Rows.Clear()
+        Me.merow = 0
         Me.ProgressBar1.Visible = True
         ' Overrides the designer's 270; see the 290 check after the loop.
         Me.ProgressBar1.Maximum = 290
@@ -51,7 +52,7 @@ Public Class frmFind
                         DataGridView1.Rows(Me.merow).Cells(0).Value = (MainForm.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", Me.count + 1.ToString))
                     End If
                     If MainForm.ToolStripComboBox1.Text = "Дополнительно книги" Then
-                        DataGridView1.Rows(Me.merow).Cells(0).Value = "http://library.example/newitems/" + MainForm.DataGridView1.Rows(Me.merow).Cells("НазваниеDataGridViewTextBoxColumn").Value + ".zip"
+                        DataGridView1.Rows(Me.merow).Cells(0).Value = "http://library.example/newitems/" + MainForm.DataGridView1.Rows(Me.count).Cells("НазваниеDataGridViewTextBoxColumn").Value + ".zip"
                         MsgBox(DataGridView1.Rows(Me.merow).Cells(0).Value)
                     End If
                     merow = merow + 1
@@ -61,7 +62,6 @@ Public Class frmFind
             ' Sections run from 0 to 29, so the last pass sets 29 * 10 = 290. That equals the
             ' Maximum set above, and the completion block after the loop depends on that equality.
             ProgressBar1.Value = Me.index * 10
-            Me.merow = 0
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             Me.index = Me.index + 1
         End While
