@@ -7,14 +7,19 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Ui
 
-    ''' <summary>Each entry answers one dialog: a DialogResult, or a path to type into a file dialog.</summary>
+    ''' <summary>
+    ''' Each entry answers one dialog: a DialogResult, a path to type into a file dialog, or what a
+    ''' user does in one of GalleRen's own dialogs (an Action(Of Form)).
+    ''' </summary>
     Private ReadOnly answers As New Queue(Of Object)
     ''' <summary>Each message box shown: its caption, a "|" and its text.</summary>
     Public ReadOnly Said As New List(Of String)
+    Private ReadOnly answered As New List(Of Form)
     Private WithEvents watcher As New Timer With {.Interval = 50}
 
     Public Sub Answer(ByVal ParamArray replies() As Object)
         answers.Clear()
+        answered.Clear()
         Said.Clear()
         For Each reply As Object In replies
             answers.Enqueue(reply)
@@ -24,9 +29,13 @@ Friend Module Ui
 
     Private Sub watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
         For Each form As Form In Application.OpenForms
-            If form.Modal AndAlso form.Visible Then
+            If form.Modal AndAlso form.Visible AndAlso Not answered.Contains(form) Then
+                answered.Add(form)
                 Dim reply As Object = If(answers.Count > 0, answers.Dequeue(), DialogResult.Cancel)
-                If TypeOf reply Is String Then
+                If TypeOf reply Is Action(Of Form) Then
+                    ' Later, outside this tick, so that a dialog the action opens is answered too.
+                    form.BeginInvoke(CType(reply, Action(Of Form)), form)
+                ElseIf TypeOf reply Is String Then
                     Dim controls As Control() = form.Controls.Cast(Of Control)().ToArray()
                     controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(reply)
                     controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
