@@ -24,7 +24,7 @@ Public Class UpdateForm
                 If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
-                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
                         isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
@@ -67,7 +67,7 @@ Public Class UpdateForm
                 If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
-                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
                         isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
@@ -104,7 +104,7 @@ Public Class UpdateForm
         Me.Text = "Состояние загрузки: " & e.ProgressPercentage.ToString & "%"
         If ProgressBar1.Value = 100 Then
             Label1.Text = "Завершено! Запуск установки..."
-            Shell("c:\gallerensetup.exe", AppWinStyle.MinimizedFocus, False)
+            Shell(Application.StartupPath & "\gallerensetup.exe", AppWinStyle.MinimizedFocus, False)
             End
         End If
     End Sub
@@ -137,7 +137,7 @@ Public Class UpdateForm
                 If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
-                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
                         isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
@@ -180,7 +180,7 @@ Public Class UpdateForm
                 If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
-                        WebClient1.DownloadFileAsync(url, "c:\gallerensetup.exe")
+                        WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
                         isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException

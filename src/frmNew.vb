@@ -110,14 +110,17 @@ Public Class frmNew
         Me.Cursor = Cursors.WaitCursor
         Dim i%
         Try
+            BooksnewBindingSource.MoveLast()
             For i = 0 To DataGridView1.Rows.Count
-                BooksnewBindingSource.MoveLast()
 
                 valueDB = DataGridView1.Rows(i).Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.ToLower
                 valueTXT = txtSearch.Text.ToLower
                 If valueDB.Contains(valueTXT) Then
                     DataGridView1.Rows(i).Visible = True
-                Else
+                    ' A bound grid can't hide the row at the currency position, so the position
+                    ' follows the matches; with no match the last row keeps it and stays shown.
+                    BooksnewBindingSource.Position = i
+                ElseIf i <> BooksnewBindingSource.Position Then
                     DataGridView1.Rows(i).Visible = False
                 End If
             Next

@@ -40,10 +40,17 @@ Public MustInherit Class FormsTest
 
     Protected Main As MainForm
 
+    ''' <summary>The ids of the processes whose command line holds the text.</summary>
+    Protected Shared Function Running(ByVal text As String) As Integer()
+        Return Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(id) id.All(AddressOf Char.IsDigit)) _
+            .Where(Function(id) File.Exists("/proc/" & id & "/cmdline") AndAlso File.ReadAllText("/proc/" & id & "/cmdline").Contains(text)) _
+            .Select(Function(id) CInt(id)).ToArray()
+    End Function
+
     ''' <summary>The bytes that the web stand-in serves for an address.</summary>
     Protected Function Served(ByVal address As String) As Byte()
         Dim link As New Uri(address)
-        Return File.ReadAllBytes(Path.Combine(Folder, "../../../../stubs/web", link.Host & Uri.UnescapeDataString(link.AbsolutePath)))
+        Return File.ReadAllBytes(Path.Combine(Folder, "../../../../stubs/WebServer/bin/Debug/net48/web", link.Host & Uri.UnescapeDataString(link.AbsolutePath)))
     End Function
 
     ''' <summary>Points the proxy settings at a port of this machine, and switches them on.</summary>

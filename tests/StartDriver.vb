@@ -2,14 +2,21 @@
 ''' The program of this test assembly, which StartTests starts as a process of its own: it runs
 ''' GalleRen.exe on this thread, in a domain of its own as "mono GalleRen.exe" would, prints what the user sees
 ''' (the banner with its loading window, the banner page, then the main window) and, once the main
-''' window is shown, clicks "Выход", which ends the process.
+''' window is shown, clicks "Выход", which ends the process. Started with "update", it runs the
+''' update window instead, as the menu opens it.
 ''' </summary>
 Module StartDriver
 
     <STAThread()> Sub Main(ByVal args As String())
-        Dim galleRen As AppDomain = AppDomain.CreateDomain("GalleRen")
-        galleRen.DoCallBack(AddressOf Watch)
-        galleRen.ExecuteAssembly(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalleRen.exe"), args)
+        If args.Length > 0 AndAlso args(0) = "update" Then
+            ' "Обновление программы", its question answered Yes; the update ends the process.
+            Ui.Answer(DialogResult.Yes)
+            Application.Run(GalleRen.My.Forms.UpdateForm)
+            Return
+        End If
+        Dim program As AppDomain = AppDomain.CreateDomain("GalleRen")
+        program.DoCallBack(AddressOf Watch)
+        program.ExecuteAssembly(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GalleRen.exe"), args)
     End Sub
 
     ''' <summary>Runs in GalleRen's domain, before its entry point.</summary>
