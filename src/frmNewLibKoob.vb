@@ -9,4 +9,9 @@ Public Class frmNewLibKoob
         Me.BooksnewTableAdapter = New newDataSetTableAdapters.booksnewTableAdapter(My.Settings.libkoobConnectionString)
         Me.Text = "Еще библиотеки"
     End Sub
+
+    ''' <summary>The main window's grid would cover this MDI child, as it would frmNew's.</summary>
+    Private Sub frmNewLibKoob_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        MainForm.DataGridView1.Visible = False
+    End Sub
 End Class

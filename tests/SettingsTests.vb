@@ -57,7 +57,9 @@ Public Class SettingsTests
     End Sub
 
     <Test()> Public Sub MoreLibrariesListsTheLibkoobBooks()
+        ChooseSection("Химия")
         Main.ToolStripMenuItem1.PerformClick()
+        Assert.That(Main.DataGridView1.Visible, Iz.False, "the main grid would cover the list")
         Dim libraries As GalleRen.frmNewLibKoob = GalleRen.My.Forms.frmNewLibKoob
         Assert.That(libraries.MdiParent, Iz.SameAs(Main))
         Assert.That(libraries.Text, Iz.EqualTo("Еще библиотеки"))
