@@ -45,7 +45,8 @@ Public Class CatalogueTests
         Ui.Answer(DialogResult.OK)
         Main.txtSearch.Text = "нет такой книги"
         Main.ToolStripButton2.PerformClick()
-        Assert.That(Ui.Said, Iz.EqualTo({"|Не выбран раздел!"}).Or.EqualTo({"GalleRen|Не выбран раздел!"}))
+        Assert.That(Ui.Said.Single(), Does.EndWith("|Не выбран раздел!"))
+        Assert.That(Main.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) r.Visible), Iz.EqualTo(1), "only the row at the currency position stays")
     End Sub
 
     <Test()> Public Sub ExportWritesOneLinkPerRow()
