@@ -5,12 +5,6 @@ Imports System.Net.Sockets
 Public Class DownloadTests
     Inherits FormsTest
 
-    Private Function SavePath(ByVal name As String) As String
-        Dim saved As String = Path.Combine(Folder, name)
-        File.Delete(saved)
-        Return saved
-    End Function
-
     <Test()> Public Sub DownloadCellAsksSavesAndDownloads()
         ChooseSection("Химия")
         Dim saved As String = SavePath("Общая химия.rar")

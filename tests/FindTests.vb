@@ -34,8 +34,7 @@ Public Class FindTests
 
     <Test()> Public Sub DownloadCellDownloadsTheResult()
         Search("механика")
-        Dim saved As String = Path.Combine(Folder, "Механика сплошных сред.rar")
-        File.Delete(saved)
+        Dim saved As String = SavePath("Механика сплошных сред.rar")
         Ui.Answer(DialogResult.Yes, saved)
         ClickCell(Finder.DataGridView1, 0, 3)
         Ui.WaitUntil(Function() Finder.StatusFind.Text = "Загрузка завершена!")

@@ -40,6 +40,13 @@ Public MustInherit Class FormsTest
 
     Protected Main As MainForm
 
+    ''' <summary>A path beside the program for a save dialog's answer, with no file there yet.</summary>
+    Protected Function SavePath(ByVal name As String) As String
+        Dim saved As String = Path.Combine(Folder, name)
+        File.Delete(saved)
+        Return saved
+    End Function
+
     ''' <summary>The ids of the processes whose command line holds the text.</summary>
     Protected Shared Function Running(ByVal text As String) As Integer()
         Return Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(id) id.All(AddressOf Char.IsDigit)) _
@@ -48,9 +55,10 @@ Public MustInherit Class FormsTest
     End Function
 
     ''' <summary>The bytes that the web stand-in serves for an address.</summary>
-    Protected Function Served(ByVal address As String) As Byte()
-        Dim link As New Uri(address)
-        Return File.ReadAllBytes(Path.Combine(Folder, "../../../../stubs/WebServer/bin/Debug/net48/web", link.Host & Uri.UnescapeDataString(link.AbsolutePath)))
+    Protected Shared Function Served(ByVal address As String) As Byte()
+        Using client As New Net.WebClient()
+            Return client.DownloadData(address)
+        End Using
     End Function
 
     ''' <summary>Points the proxy settings at a port of this machine, and switches them on.</summary>

@@ -25,8 +25,7 @@ Public Class SettingsTests
         Assert.That(settings.CheckBox1.Checked)
 
         ChooseSection("Химия")
-        Dim saved As String = Path.Combine(Folder, "Общая химия.rar")
-        File.Delete(saved)
+        Dim saved As String = SavePath("Общая химия.rar")
         Ui.Answer(DialogResult.Yes, saved)
         ClickCell(Main.DataGridView1, 0, 3)
         Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка завершена!")
