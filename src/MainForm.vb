@@ -422,12 +422,11 @@ Public Class MainForm
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
-                            UserNameInfo.Domain = UserName + ":" + frmProxy.TextBox2.Text
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
                             ' WebClient.Proxy keeps this proxy after the download ends. Later
                             ' calls on the same WebClient use it too: the update and banner checks
-                            ' in Timer2_Tick and downloads made with the checkbox off.
+                            ' in Timer2_Tick, until a download made with the checkbox off drops it.
                             WebClient.Proxy = IE_PROXY
                             WebClient.Proxy.Credentials = UserNameInfo
                             ProgressBar1.Visible = True
@@ -439,7 +438,7 @@ Public Class MainForm
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)
                             isBusy = True
 
-                        Catch ex As System.UriFormatException
+                        Catch ex As Exception
                             DataGridView1.Enabled = True
                             Me.ToolStripButton1.Visible = False
                             Me.StatusLabel.Text = "Ошибка соединения!"
@@ -469,9 +468,10 @@ Public Class MainForm
                         Me.ToolStripButton1.Visible = True
                         Me.StatusLabel.Text = "Идет соединение с сервером..."
                         Try
-                            ' WebClient.Proxy is not set here. It is Nothing (a direct connection)
-                            ' from the designer, unless an earlier proxied download replaced it.
+                            ' An earlier proxied download's proxy is dropped, so this one goes direct,
+                            ' as with the designer's Proxy Nothing.
                             Dim uri = New Uri(link)
+                            WebClient.Proxy = Nothing
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)
@@ -553,6 +553,7 @@ Public Class MainForm
             Cursor.Current = System.Windows.Forms.Cursors.Default
             Me.Text = Application.ProductName & " " & Application.ProductVersion
             ProgressBar1.Visible = False
+            MessageBox.Show(ex.Message, "Ошибка!")
         End Try
         Me.Text = Application.ProductName & " " & Application.ProductVersion
         ProgressBar1.Visible = False
@@ -611,8 +612,8 @@ Public Class MainForm
     ''' <summary>
     ''' Reads proxy settings from OptionProxy.dat, one value per line in this order: host, port,
     ''' enabled flag, login, password. The path is relative, so it resolves against the current
-    ''' directory, not Application.StartupPath. Any error jumps to L0; fields read before it keep
-    ''' their values, and the rest keep their designer values.
+    ''' directory, not Application.StartupPath. Any error jumps to L0, which closes the file; fields
+    ''' read before it keep their values, and the rest keep their designer values.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -631,6 +632,7 @@ Public Class MainForm
         frmProxy.txtPassword.Text = d.ReadLine()
         d.Close()
 L0:
+        If d IsNot Nothing Then d.Close()
     End Sub
 
     Private Sub ПоискКнигВИнтернетеToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискКнигВИнтернетеToolStripMenuItem1.Click
@@ -790,6 +792,7 @@ L0:
             Catch ex As Exception
 
             End Try
+            sw.Close()
             If MsgBox("Экспорт ссылок успешно завершен!" & vbNewLine & _
                       "Файл расположен здесь: " & Application.StartupPath + "\exportlinks.txt", _
                        MsgBoxStyle.YesNo + MsgBoxStyle.Question, " Открыть файл?") = MsgBoxResult.Yes Then
@@ -797,7 +800,6 @@ L0:
             End If
 
 
-            sw.Close()
         End If
     End Sub
 
@@ -844,7 +846,6 @@ L0:
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
-                            UserNameInfo.Domain = UserName + ":" + frmProxy.TextBox2.Text
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
                             WebClient.Proxy = IE_PROXY
@@ -854,7 +855,7 @@ L0:
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)
                             isBusy = True
 
-                        Catch ex As System.UriFormatException
+                        Catch ex As Exception
                             DataGridView1.Enabled = True
                             Me.ToolStripButton1.Visible = False
                             Me.StatusLabel.Text = "Ошибка соединения!"
@@ -885,6 +886,7 @@ L0:
                         Me.StatusLabel.Text = "Идет соединение с сервером..."
                         Try
                             Dim uri = New Uri(link)
+                            WebClient.Proxy = Nothing
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)
@@ -942,6 +944,7 @@ L0:
             Catch ex As Exception
 
             End Try
+            sw.Close()
             If MsgBox("Экспорт ссылок успешно завершен!" & vbNewLine & _
                        "Файл расположен здесь: " & Application.StartupPath + "\exportlinks.txt", _
                        MsgBoxStyle.YesNo + MsgBoxStyle.Question, " Открыть файл?") = MsgBoxResult.Yes Then
@@ -949,7 +952,6 @@ L0:
             End If
 
 
-            sw.Close()
         End If
 
     End Sub
@@ -1003,7 +1005,6 @@ L0:
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
-                            UserNameInfo.Domain = UserName + ":" + frmProxy.TextBox2.Text
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
                             WebClient.Proxy = IE_PROXY
@@ -1013,7 +1014,7 @@ L0:
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)
                             isBusy = True
 
-                        Catch ex As System.UriFormatException
+                        Catch ex As Exception
                             DataGridView1.Enabled = True
                             Me.ToolStripButton1.Visible = False
                             Me.StatusLabel.Text = "Ошибка соединения!"
@@ -1044,6 +1045,7 @@ L0:
                         Me.StatusLabel.Text = "Идет соединение с сервером..."
                         Try
                             Dim uri = New Uri(link)
+                            WebClient.Proxy = Nothing
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
                             WebClient.DownloadFileAsync(uri, Me.SaveFile.FileName)

@@ -2,6 +2,7 @@ Public Class UpdateForm
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If WebClient1.IsBusy Then Exit Sub
         Try
             If frmProxy.CheckBox1.Checked = False Then
                 Dim isAsysnCall As Boolean
@@ -51,7 +52,6 @@ Public Class UpdateForm
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
                 Dim sSERVER = frmProxy.TextBox1.Text
                 Dim sPORT = CInt(frmProxy.TextBox2.Text)
-                wCred.Domain = sSERVER & ":" & frmProxy.TextBox2.Text
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text
                 WebClient1.Proxy = wProxy
@@ -86,8 +86,16 @@ Public Class UpdateForm
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
-        Label1.Text = "Загрузка завершена!"
         ProgressBar1.Value = 0
+        ' The installer starts only once its file is whole and closed.
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Ошибка!")
+            Label1.Text = "Обновление не завершено!"
+        ElseIf Not e.Cancelled Then
+            Label1.Text = "Завершено! Запуск установки..."
+            Shell(Application.StartupPath & "\gallerensetup.exe", AppWinStyle.MinimizedFocus, False)
+            End
+        End If
     End Sub
 
     Private Sub WebClient1_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WebClient1.DownloadProgressChanged
@@ -102,11 +110,6 @@ Public Class UpdateForm
         lbStatus.Text = "Идет загрузка программы ждите... Загружено " & byteNow.ToString & " Кб. из " & byteTotal.ToString & " Кб."
 
         Me.Text = "Состояние загрузки: " & e.ProgressPercentage.ToString & "%"
-        If ProgressBar1.Value = 100 Then
-            Label1.Text = "Завершено! Запуск установки..."
-            Shell(Application.StartupPath & "\gallerensetup.exe", AppWinStyle.MinimizedFocus, False)
-            End
-        End If
     End Sub
 
     Private Sub UpdateForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -164,7 +167,6 @@ Public Class UpdateForm
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
                 Dim sSERVER = frmProxy.TextBox1.Text
                 Dim sPORT = CInt(frmProxy.TextBox2.Text)
-                wCred.Domain = sSERVER & ":" & frmProxy.TextBox2.Text
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text
                 WebClient1.Proxy = wProxy

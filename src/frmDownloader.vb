@@ -72,8 +72,10 @@ Public Class frmDownloader
     Private Sub btnStartDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartDownload.Click
 
         Try
+            ' A click while the queue downloads is ignored; DownloadStatus is cleared when the
+            ' chain of downloads ends or fails.
+            If DownloadStatus Then Exit Sub
             DownloadStatus = True
-            ' RunWorkerAsync throws while the worker is still busy, so a second click is ignored.
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
         End Try
@@ -81,7 +83,7 @@ Public Class frmDownloader
 
     Private Sub OnDownloadProgressChanged(ByVal sender As Object, ByVal e As Pantheon.Software.Networking.FileDownloadProgressChangedEventArgs)
 
-        StatusDown.Text = "Идет загрузка: " & FileList.Items(0).Text & " Завершено: " & e.ProgressPercentage.ToString & "%"
+        StatusDown.Text = "Идет загрузка: " & FileList.Items(n).Text & " Завершено: " & e.ProgressPercentage.ToString & "%"
         ' Int truncates. For example, 1536000 bytes shows as 1500 Кб, and 1500 bytes shows as 1
         ' Кб.
         StatusTop.Text = "Загрузка...  Скачано: " & Int(e.BytesReceived / 1024).ToString & " Кб. / " & Int(e.TotalBytesToReceive / 1024).ToString & " Кб."
@@ -104,7 +106,7 @@ Public Class frmDownloader
         If n <> FileList.Items.Count Then
             FileList.Items(n).SubItems(2).Text = "соединение"
             ' If the next row's link is not a valid URI or the download fails to start, the error
-            ' is swallowed. The chain then stops, and that row keeps the "соединение" status.
+            ' is shown. The chain then stops, and that row keeps the "соединение" status.
             Try
                 Dim theFileDownloader As Pantheon.Software.Networking.FileDownloader
                 Dim theUri As System.Uri = _
@@ -121,28 +123,43 @@ Public Class frmDownloader
                 theFileDownloader.Download(theUri, theDownloadFolder)
                 FileList.Items(n).SubItems(2).Text = "загрузка"
             Catch ex As Exception
+                DownloadStatus = False
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Ошибка!")
             End Try
+        Else
+            DownloadStatus = False
         End If
         StatusDown.Text = "Завершено!"
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' Starting again always begins from the first row.
-        n = 0
-        FileList.Items(n).SubItems(2).Text = "cоединение"
-        Dim theFileDownloader As Pantheon.Software.Networking.FileDownloader
-        Dim theUri As System.Uri = _
-          New System.Uri(FileList.Items(n).SubItems(1).Text)
-        Dim theDownloadFolder As String = Application.StartupPath & "\MyDownloads\"
+        ' The list belongs to the window's thread, so the first download starts there; its
+        ' events, and the downloads that follow, then arrive there too.
+        Me.Invoke(Sub()
+                      ' Starting again always begins from the first row.
+                      n = 0
+                      FileList.Items(n).SubItems(2).Text = "cоединение"
+                      Dim theFileDownloader As Pantheon.Software.Networking.FileDownloader
+                      Dim theUri As System.Uri = _
+                        New System.Uri(FileList.Items(n).SubItems(1).Text)
+                      Dim theDownloadFolder As String = Application.StartupPath & "\MyDownloads\"
 
-        theFileDownloader = New Pantheon.Software.Networking.FileDownloader()
-        theFileDownloader.Proxy = System.Net.WebRequest.DefaultWebProxy
-        theFileDownloader.Credentials = _
-          System.Net.CredentialCache.DefaultCredentials
-        AddHandler theFileDownloader.DownloadCompleted, AddressOf OnDownloadCompleted
-        AddHandler theFileDownloader.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
-        FileList.Items(n).SubItems(2).Text = "загрузка"
-        theFileDownloader.Download(theUri, theDownloadFolder)
+                      theFileDownloader = New Pantheon.Software.Networking.FileDownloader()
+                      theFileDownloader.Proxy = System.Net.WebRequest.DefaultWebProxy
+                      theFileDownloader.Credentials = _
+                        System.Net.CredentialCache.DefaultCredentials
+                      AddHandler theFileDownloader.DownloadCompleted, AddressOf OnDownloadCompleted
+                      AddHandler theFileDownloader.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
+                      FileList.Items(n).SubItems(2).Text = "загрузка"
+                      theFileDownloader.Download(theUri, theDownloadFolder)
+                  End Sub)
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            DownloadStatus = False
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "Ошибка!")
+        End If
     End Sub
 
     Private Sub btnMeClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeClose.Click
@@ -154,6 +171,7 @@ Public Class frmDownloader
 
         ' This overwrites the list file. It is rebuilt from the rows that remain, using the blank,
         ' name, link layout that the load loop expects.
+        If FileList.SelectedItems.Count = 0 Then Exit Sub
         Dim sw As New StreamWriter(Application.StartupPath & "\DownloadList.opt")
         Dim ct As Int32
 

@@ -141,14 +141,11 @@ p1:
                         'Запускаем метод DownloadFileAsync для объекта WebClient
                         Try
                             Dim uri As New System.Uri(link)
-                            ' Only UriFormatException is caught below. A non-numeric port raises
-                            ' InvalidCastException, which leaves this handler uncaught.
                             Dim port As Integer = frmProxy.TextBox2.Text
                             Dim credentials As New Net.NetworkCredential
                             Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
                             Dim domain As String = frmProxy.TextBox1.Text
                             port = frmProxy.TextBox2.Text
-                            credentials.Domain = domain & ":" & frmProxy.TextBox2.Text
                             credentials.UserName = frmProxy.txtLogin.Text
                             credentials.Password = frmProxy.txtPassword.Text
                             WebClient.Proxy = myProxy
@@ -160,7 +157,7 @@ p1:
                             ' WebClient_DownloadProgressChanged.
                             WebClient.DownloadFileAsync(uri, SaveFile.FileName)
                             isBusy = True
-                        Catch ex As UriFormatException
+                        Catch ex As Exception
                             Me.DataGridView1.Enabled = True
                             Me.Text = "Ошибка соединения!"
                             MessageBox.Show("Ошибка: " & ex.Message & " попробуте позже, или напишите на support@library.example", "Ошибка!")
@@ -178,7 +175,7 @@ p1:
             End If
         End If
 
-        ' Mirrors the branch above without setting a proxy.
+        ' Mirrors the branch above, with no proxy.
         If frmProxy.CheckBox1.Checked = False Then
             SaveFile.FileName = filename
 
@@ -202,6 +199,7 @@ p1:
                         'Запускаем метод DownloadFileAsync для объекта WebClient
                         Try
                             Dim uri As New System.Uri(link)
+                            WebClient.Proxy = Nothing
                             Me.ProgressBar1.Visible = True
                             Me.ProgressBar1.Value = 0
                             WebClient.DownloadFileAsync(uri, SaveFile.FileName)
@@ -327,7 +325,6 @@ p1:
                         Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
                         Dim domain As String = frmProxy.TextBox1.Text
                         port = frmProxy.TextBox2.Text
-                        credentials.Domain = domain & ":" & frmProxy.TextBox2.Text
                         credentials.UserName = frmProxy.txtLogin.Text
                         credentials.Password = frmProxy.txtPassword.Text
                         WebClient.Proxy = myProxy
@@ -336,7 +333,7 @@ p1:
                         Me.ProgressBar1.Value = 0
                         WebClient.DownloadFileAsync(uri, SaveFile.FileName)
                         isBusy = True
-                    Catch ex As UriFormatException
+                    Catch ex As Exception
                         Me.DataGridView1.Enabled = True
                         Me.Text = "Ошибка соединения!"
                         MessageBox.Show("Ошибка: " & ex.Message & " попробуте позже, или напишите на support@library.example", "Ошибка!")
@@ -373,6 +370,7 @@ p1:
                     'Запускаем метод DownloadFileAsync для объекта WebClient
                     Try
                         Dim uri As New System.Uri(link)
+                        WebClient.Proxy = Nothing
                         Me.ProgressBar1.Visible = True
                         Me.ProgressBar1.Value = 0
                         WebClient.DownloadFileAsync(uri, SaveFile.FileName)
@@ -476,7 +474,7 @@ p1:
         Save.Close()
         Dim index As Integer
         Try
-            For index = 0 To frmDownloader.FileList.Items.Count
+            For index = frmDownloader.FileList.Items.Count - 1 To 0 Step -1
                 frmDownloader.FileList.Items.Remove(frmDownloader.FileList.Items(index))
             Next
         Catch ex As Exception

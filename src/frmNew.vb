@@ -22,7 +22,7 @@ Public Class frmNew
             Me.BooksnewTableAdapter.Fill(Me.NewDataSet.booksnew)
             DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Descending)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ошибка!")
         End Try
         MainForm.ToolStripMenuItem1.Visible = False
         MainForm.ToolBar.Visible = False
@@ -61,7 +61,7 @@ Public Class frmNew
                 StatusLabel.Text = "Не могу соединиться с сервером!"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ошибка!")
         End Try
     End Sub
 
@@ -90,7 +90,7 @@ Public Class frmNew
     End Sub
 
     Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
-        If DataGridView1.CurrentRow.Cells(3).Selected = True Then
+        If DataGridView1.CurrentRow IsNot Nothing AndAlso DataGridView1.CurrentRow.Cells(3).Selected = True Then
             link = DataGridView1.CurrentRow.Cells(1).Value
             file = DataGridView1.CurrentRow.Cells(2).Value
             If MessageBox.Show("Загрузить файл: " & file & "?", "Запрос!", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -111,7 +111,7 @@ Public Class frmNew
         Dim i%
         Try
             BooksnewBindingSource.MoveLast()
-            For i = 0 To DataGridView1.Rows.Count
+            For i = 0 To DataGridView1.Rows.Count - 1
 
                 valueDB = DataGridView1.Rows(i).Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.ToLower
                 valueTXT = txtSearch.Text.ToLower
@@ -132,7 +132,7 @@ Public Class frmNew
     End Sub
 
     Private Sub СкачатьКнигуToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СкачатьКнигуToolStripMenuItem.Click
-
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         link = DataGridView1.CurrentRow.Cells(1).Value
         file = DataGridView1.CurrentRow.Cells(2).Value
         If MessageBox.Show("Загрузить файл: " & file & "?", "Запрос!", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -144,6 +144,7 @@ Public Class frmNew
 
     Private Sub СкопироватьВБуферToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СкопироватьВБуферToolStripMenuItem.Click
         Try
+            link = DataGridView1.CurrentRow.Cells(1).Value
             Clipboard.SetText(link)
             MsgBox("Ссылка сохранена в буфере обмена", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Информация!")
         Catch ex As Exception
@@ -168,12 +169,12 @@ Public Class frmNew
         Catch ex As Exception
 
         End Try
+        linksFile.Close()
         Dim msgR As Microsoft.VisualBasic.MsgBoxResult
         msgR = MsgBox("Экспорт ссылок успешно завершен!" & Chr(13) & Chr(10) & "Файл расположен здесь: " & Application.StartupPath & "\exportlinks.txt", 36, " Открыть файл?")
         If msgR = MsgBoxResult.Yes Then
             Process.Start(Application.StartupPath & "\exportlinks.txt")
         End If
-        linksFile.Close()
     End Sub
 
     Private Sub ЗакрытьРазделToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЗакрытьРазделToolStripMenuItem.Click
@@ -218,7 +219,7 @@ Public Class frmNew
 
         W.Close()
         Try
-            For cl = 0 To frmDownloader.FileList.Items.Count
+            For cl = frmDownloader.FileList.Items.Count - 1 To 0 Step -1
                 frmDownloader.FileList.Items.Remove(frmDownloader.FileList.Items(cl))
             Next
         Catch ex As Exception

@@ -49,19 +49,31 @@ Public Class CatalogueTests
         Assert.That(Main.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) r.Visible), Iz.EqualTo(1), "only the row at the currency position stays")
     End Sub
 
+    ''' <summary>
+    ''' Exports, and answers the "Открыть файл?" question with No; returns the question (caption,
+    ''' "|", the start of its text) and the exported links as the file holds them while it is asked.
+    ''' </summary>
+    Private Function ExportAsOpened(ByVal export As ToolStripItem) As String()
+        Dim seen As String() = Nothing
+        Ui.Answer(New Action(Of Form)(Sub(question)
+                                          Using exported As New StreamReader(New FileStream(Path.Combine(Folder, "exportlinks.txt"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+                                              Dim asked As String = CStr(question.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(question))
+                                              seen = {question.Text & "|" & asked.Substring(0, 32)}.Concat(exported.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)).ToArray()
+                                          End Using
+                                          question.DialogResult = DialogResult.No
+                                      End Sub))
+        export.PerformClick()
+        Return seen
+    End Function
+
     <Test()> Public Sub ExportWritesOneLinkPerRow()
         ChooseSection("Химия")
-        Ui.Answer(DialogResult.No)
-        Main.ToolStripButton3.PerformClick()
-        Assert.That(File.ReadAllLines(Path.Combine(Folder, "exportlinks.txt")), Iz.EqualTo(Enumerable.Range(1, 4).Select(Function(n) "http://reader-app.example/books/24/" & n & ".rar")))
-        Assert.That(Ui.Said.Single(), Does.StartWith(" Открыть файл?|Экспорт ссылок успешно завершен!"))
+        Assert.That(ExportAsOpened(Main.ToolStripButton3), Iz.EqualTo({" Открыть файл?|Экспорт ссылок успешно завершен!"}.Concat(Enumerable.Range(1, 4).Select(Function(n) "http://reader-app.example/books/24/" & n & ".rar"))))
     End Sub
 
     <Test()> Public Sub ExportFromTheMenuTakesEachRowsOwnLinkInTheELibraries()
         ChooseSection("Электронная библиотека фентези")
-        Ui.Answer(DialogResult.No)
-        Main.ЭкспортСсылокToolStripMenuItem.PerformClick()
-        Assert.That(File.ReadAllLines(Path.Combine(Folder, "exportlinks.txt")), Iz.EqualTo(Enumerable.Range(1, 4).Select(Function(n) "http://library.example/fentezi/" & n & ".zip")))
+        Assert.That(ExportAsOpened(Main.ЭкспортСсылокToolStripMenuItem), Iz.EqualTo({" Открыть файл?|Экспорт ссылок успешно завершен!"}.Concat(Enumerable.Range(1, 4).Select(Function(n) "http://library.example/fentezi/" & n & ".zip"))))
         ChooseSection("Дополнительно книги")
         Ui.Answer(DialogResult.No)
         Main.ЭкспортСсылокToolStripMenuItem.PerformClick()

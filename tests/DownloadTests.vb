@@ -34,6 +34,68 @@ Public Class DownloadTests
         Assert.That(Ui.Said, Iz.EqualTo({"Запрос!|Загрузить файл: 01 Солярис?"}))
         Assert.That(File.ReadAllBytes(saved), Iz.EqualTo(Served("http://library.example/fantastika/1.zip")))
         Assert.That(Main.WebClient.ResponseHeaders("Via"), Does.Contain("stand-in-proxy"))
+
+        GalleRen.My.Forms.frmProxy.CheckBox1.Checked = False
+        Ui.Answer(DialogResult.Yes, SavePath("Солярис, снова.rar"))
+        ClickCell(Main.DataGridView1, 0, 3)
+        Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка завершена!")
+        Assert.That(Main.WebClient.ResponseHeaders("Via"), Iz.Null, "the proxy is off")
+    End Sub
+
+    <Test()> Public Sub ProxyGetsTheLoginAsTyped()
+        Dim asking As New TcpListener(IPAddress.Loopback, 0)
+        asking.Start()
+        Dim logins As New List(Of String)
+        Dim proxy As New Threading.Thread(Sub() AskForLogin(asking, logins)) With {.IsBackground = True}
+        proxy.Start()
+        Try
+            UseProxy(CType(asking.LocalEndpoint, IPEndPoint).Port)
+            GalleRen.My.Forms.frmProxy.txtLogin.Text = "reader"
+            GalleRen.My.Forms.frmProxy.txtPassword.Text = "secret"
+            ChooseSection("Химия")
+            Ui.Answer(DialogResult.Yes, SavePath("Общая химия.rar"), DialogResult.OK)
+            ClickCell(Main.DataGridView1, 0, 3)
+            Ui.WaitUntil(Function() Main.StatusLabel.Text = "Загрузка не завершена!")
+            SyncLock logins
+                Assert.That(logins, Has.Member("Basic " & Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("reader:secret"))))
+            End SyncLock
+        Finally
+            asking.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>A proxy that asks every request for a login (407) and keeps the logins it is sent.</summary>
+    Private Shared Sub AskForLogin(ByVal listener As TcpListener, ByVal logins As List(Of String))
+        Dim refusal As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 407 Proxy Authentication Required" & vbCrLf & "Proxy-Authenticate: Basic realm=""books""" & vbCrLf &
+                                                             "Content-Length: 0" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+        Try
+            Do
+                Using client As TcpClient = listener.AcceptTcpClient()
+                    Dim request As New StreamReader(client.GetStream(), Text.Encoding.ASCII)
+                    Dim line As String = request.ReadLine()
+                    Do While Not String.IsNullOrEmpty(line)
+                        If line.StartsWith("Proxy-Authorization: ") Then
+                            SyncLock logins
+                                logins.Add(line.Substring(21))
+                            End SyncLock
+                        End If
+                        line = request.ReadLine()
+                    Loop
+                    client.GetStream().Write(refusal, 0, refusal.Length)
+                End Using
+            Loop
+        Catch ex As SocketException
+        End Try
+    End Sub
+
+    <Test()> Public Sub ProxyPortThatIsNoNumberIsReported()
+        UseProxy(8080)
+        GalleRen.My.Forms.frmProxy.TextBox2.Text = "восемь"
+        ChooseSection("Химия")
+        Ui.Answer(DialogResult.Yes, SavePath("Общая химия.rar"), DialogResult.OK)
+        ClickCell(Main.DataGridView1, 0, 3)
+        Assert.That(Ui.Said(1), Does.StartWith("Ошибка!|Ошибка: "))
+        Assert.That(Main.DataGridView1.Enabled And Not Main.ToolStripButton1.Visible)
     End Sub
 
     <Test()> Public Sub AnsweringNoOrCancellingTheDialogCancels()

@@ -42,6 +42,16 @@ Public Class FindTests
         Assert.That(File.ReadAllBytes(saved), Iz.EqualTo(Served("http://reader-app.example/books/12/3.rar")))
     End Sub
 
+    <Test()> Public Sub ProxyPortThatIsNoNumberIsReported()
+        UseProxy(8080)
+        GalleRen.My.Forms.frmProxy.TextBox2.Text = "восемь"
+        Search("механика")
+        Ui.Answer(DialogResult.Yes, SavePath("Механика сплошных сред.rar"), DialogResult.OK)
+        ClickCell(Finder.DataGridView1, 0, 3)
+        Assert.That(Ui.Said(1), Does.StartWith("Ошибка!|Ошибка: "))
+        Assert.That(Finder.DataGridView1.Enabled)
+    End Sub
+
     <Test()> Public Sub CopyExportAndQueueTakeTheResultsLinks()
         Search("механика")
         ClickCell(Finder.DataGridView1, 1, 1)

@@ -62,15 +62,24 @@ Public Class NewBooksTests
         Assert.That(Ui.Said, Iz.EqualTo({"Запрос!|Загрузить файл: Краткий курс физики?"}))
     End Sub
 
+    <Test()> Public Sub ClickInAnEmptyListAsksNothing()
+        NewBooks.NewDataSet.booksnew.Clear()
+        Raise(NewBooks.DataGridView1, "OnClick", EventArgs.Empty)
+        Assert.That(Ui.Said, Iz.Empty)
+    End Sub
+
     <Test()> Public Sub CopyExportAndQueueTakeTheBooksLinks()
-        Ui.Answer(DialogResult.No, DialogResult.OK, DialogResult.No)
+        Ui.Answer(DialogResult.No, DialogResult.OK, DialogResult.OK, DialogResult.No)
         ClickCell(NewBooks.DataGridView1, 1, 3)
         NewBooks.СкопироватьВБуферToolStripMenuItem.PerformClick()
         Assert.That(Clipboard.GetText(), Iz.EqualTo("http://reader-app.example/new/3.rar"))
+        ClickCell(NewBooks.DataGridView1, 2, 2)
+        NewBooks.СкопироватьВБуферToolStripMenuItem.PerformClick()
+        Assert.That(Clipboard.GetText(), Iz.EqualTo("http://reader-app.example/new/2.rar"), "the link of the row clicked last")
         NewBooks.ЭкспортСсылокToolStripMenuItem.PerformClick()
         Assert.That(File.ReadAllLines(Path.Combine(Folder, "exportlinks.txt")), Iz.EqualTo({4, 3, 2, 1}.Select(Function(n) "http://reader-app.example/new/" & n & ".rar")))
         NewBooks.ДобавитьВЗагрузкиToolStripMenuItem.PerformClick()
-        Assert.That(File.ReadAllText(Path.Combine(Folder, "DownloadList.opt")), Iz.EqualTo(vbLf & "История России в датах" & vbLf & "http://reader-app.example/new/3.rar" & vbLf))
+        Assert.That(File.ReadAllText(Path.Combine(Folder, "DownloadList.opt")), Iz.EqualTo(vbLf & "Основы программирования" & vbLf & "http://reader-app.example/new/2.rar" & vbLf))
     End Sub
 
     <Test()> Public Sub CloseSectionGivesTheMainWindowItsBarsBack()

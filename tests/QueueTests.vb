@@ -31,8 +31,13 @@ Public Class QueueTests
         Assert.That(downloader.FileList.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text & " " & item.SubItems(1).Text & " " & item.SubItems(2).Text),
                     Iz.EqualTo({"01 Общая химия " & Chemistry & "1.rar Ожидание", "02 Органическая химия " & Chemistry & "2.rar Ожидание"}))
         Assert.That(Main.DataGridView1.Visible Or Main.ToolBar.Visible Or Main.ToolStrip1.Visible, Iz.False)
-        downloader.btnStartDownload.PerformClick()
-        Ui.WaitUntil(Function() downloader.FileList.Items.Cast(Of ListViewItem)().All(Function(item) item.SubItems(2).Text = "Завершено!"))
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            downloader.btnStartDownload.PerformClick()
+            Ui.WaitUntil(Function() downloader.FileList.Items.Cast(Of ListViewItem)().All(Function(item) item.SubItems(2).Text = "Завершено!"))
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
         For Each number As String In {"1", "2"}
             Assert.That(File.ReadAllBytes(Path.Combine(Folder, "MyDownloads", number & ".rar")), Iz.EqualTo(Served(Chemistry & number & ".rar")))
         Next
@@ -47,6 +52,43 @@ Public Class QueueTests
         downloader.btnDelDownload.PerformClick()
         Assert.That(downloader.FileList.Items.Count, Iz.EqualTo(1))
         Assert.That(Queue, Iz.EqualTo(vbLf & "02 Органическая химия" & vbLf & Chemistry & "2.rar" & vbLf))
+        downloader.btnDelDownload.PerformClick()
+        Assert.That(downloader.FileList.Items.Count, Iz.EqualTo(1), "nothing is selected now")
+        Assert.That(Queue, Iz.EqualTo(vbLf & "02 Органическая химия" & vbLf & Chemistry & "2.rar" & vbLf))
+    End Sub
+
+    <Test()> Public Sub StartOnAnEmptyQueueSaysWhyEachTime()
+        Main.btnShowDownloadForm.PerformClick()
+        Dim downloader As GalleRen.frmDownloader = GalleRen.My.Forms.frmDownloader
+        Ui.Answer(DialogResult.OK, DialogResult.OK)
+        For Each time As Integer In {1, 2}
+            downloader.btnStartDownload.PerformClick()
+            Ui.WaitUntil(Function() Ui.Said.Count = time)
+        Next
+        Assert.That(Ui.Said(1), Does.StartWith("Ошибка!|"))
+    End Sub
+
+    <Test()> Public Sub StartWhileTheQueueRunsLeavesItAlone()
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        silent.Start()
+        Try
+            File.WriteAllText(Path.Combine(Folder, "DownloadList.opt"), vbLf & "01 Общая химия" & vbLf & "http://127.0.0.1:" & CType(silent.LocalEndpoint, Net.IPEndPoint).Port & "/1.rar" & vbLf)
+            Main.btnShowDownloadForm.PerformClick()
+            Dim downloader As GalleRen.frmDownloader = GalleRen.My.Forms.frmDownloader
+            downloader.btnStartDownload.PerformClick()
+            Ui.WaitUntil(Function() silent.Pending())
+            Using first As Net.Sockets.TcpClient = silent.AcceptTcpClient()
+                Ui.WaitUntil(Function() Not downloader.BackgroundWorker1.IsBusy)
+                downloader.btnStartDownload.PerformClick()
+                Dim later As Date = Date.Now.AddSeconds(2)
+                Ui.WaitUntil(Function() Date.Now > later)
+                Assert.That(downloader.FileList.Items(0).SubItems(2).Text, Iz.EqualTo("загрузка"), "the first download still runs")
+                Assert.That(silent.Pending(), Iz.False)
+            End Using
+            Ui.WaitUntil(Function() downloader.FileList.Items(0).SubItems(2).Text = "Завершено!")
+        Finally
+            silent.Stop()
+        End Try
     End Sub
 
     <Test()> Public Sub CloseGivesTheMainWindowItsGridAndBarsBack()

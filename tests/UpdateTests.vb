@@ -30,6 +30,22 @@ Public Class UpdateTests
         Assert.That(update.Label1.Text, Iz.EqualTo("Обновление не завершено!"))
     End Sub
 
+    <Test()> Public Sub UpdateThatCannotBeSavedSaysSo()
+        Dim installer As String = Path.Combine(Folder, "gallerensetup.exe")
+        File.Delete(installer)
+        Directory.CreateDirectory(installer)
+        Try
+            Ui.Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+            TickTimer2()
+            Dim update As GalleRen.UpdateForm = GalleRen.My.Forms.UpdateForm
+            Ui.WaitUntil(Function() Ui.Said.Count = 3)
+            Assert.That(Ui.Said(2), Does.StartWith("Ошибка!|"))
+            Assert.That(update.Label1.Text, Iz.EqualTo("Обновление не завершено!"))
+        Finally
+            Directory.Delete(installer)
+        End Try
+    End Sub
+
     <Test()> Public Sub UpdateDownloadsAndStartsTheInstallerThenEnds()
         Dim installer As String = Path.Combine(Folder, "gallerensetup.exe")
         File.Delete(installer)
