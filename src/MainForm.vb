@@ -420,7 +420,6 @@ Public Class MainForm
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
@@ -844,7 +843,6 @@ L0:
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
@@ -1003,7 +1001,6 @@ L0:
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
                             Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            Dim UserName As String = frmProxy.TextBox1.Text
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text

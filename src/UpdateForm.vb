@@ -50,7 +50,6 @@ Public Class UpdateForm
                 Dim PORTINT = CInt(frmProxy.TextBox2.Text)
                 Dim wCred As New System.Net.NetworkCredential
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
-                Dim sSERVER = frmProxy.TextBox1.Text
                 Dim sPORT = CInt(frmProxy.TextBox2.Text)
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text
@@ -165,7 +164,6 @@ Public Class UpdateForm
                 Dim PORTINT = CInt(frmProxy.TextBox2.Text)
                 Dim wCred As New System.Net.NetworkCredential
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
-                Dim sSERVER = frmProxy.TextBox1.Text
                 Dim sPORT = CInt(frmProxy.TextBox2.Text)
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text

@@ -144,7 +144,6 @@ p1:
                             Dim port As Integer = frmProxy.TextBox2.Text
                             Dim credentials As New Net.NetworkCredential
                             Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
-                            Dim domain As String = frmProxy.TextBox1.Text
                             port = frmProxy.TextBox2.Text
                             credentials.UserName = frmProxy.txtLogin.Text
                             credentials.Password = frmProxy.txtPassword.Text
@@ -323,7 +322,6 @@ p1:
                         Dim port As Integer = frmProxy.TextBox2.Text
                         Dim credentials As New Net.NetworkCredential
                         Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
-                        Dim domain As String = frmProxy.TextBox1.Text
                         port = frmProxy.TextBox2.Text
                         credentials.UserName = frmProxy.txtLogin.Text
                         credentials.Password = frmProxy.txtPassword.Text

@@ -50,15 +50,15 @@ Public Class CatalogueTests
     End Sub
 
     ''' <summary>
-    ''' Exports, and answers the "Открыть файл?" question with No; returns the question (caption,
-    ''' "|", the start of its text) and the exported links as the file holds them while it is asked.
+    ''' Exports and answers the "Открыть файл?" question with No, keeping it in Ui.Said; returns
+    ''' the exported links as the file holds them while the question is asked.
     ''' </summary>
     Private Function ExportAsOpened(ByVal export As ToolStripItem) As String()
         Dim seen As String() = Nothing
         Ui.Answer(New Action(Of Form)(Sub(question)
+                                          Ui.Said.Add(Ui.Question(question))
                                           Using exported As New StreamReader(New FileStream(Path.Combine(Folder, "exportlinks.txt"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-                                              Dim asked As String = CStr(question.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(question))
-                                              seen = {question.Text & "|" & asked.Substring(0, 32)}.Concat(exported.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)).ToArray()
+                                              seen = exported.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
                                           End Using
                                           question.DialogResult = DialogResult.No
                                       End Sub))
@@ -68,12 +68,14 @@ Public Class CatalogueTests
 
     <Test()> Public Sub ExportWritesOneLinkPerRow()
         ChooseSection("Химия")
-        Assert.That(ExportAsOpened(Main.ToolStripButton3), Iz.EqualTo({" Открыть файл?|Экспорт ссылок успешно завершен!"}.Concat(Enumerable.Range(1, 4).Select(Function(n) "http://reader-app.example/books/24/" & n & ".rar"))))
+        Assert.That(ExportAsOpened(Main.ToolStripButton3), Iz.EqualTo(Enumerable.Range(1, 4).Select(Function(n) "http://reader-app.example/books/24/" & n & ".rar")))
+        Assert.That(Ui.Said.Single(), Does.StartWith(" Открыть файл?|Экспорт ссылок успешно завершен!"))
     End Sub
 
     <Test()> Public Sub ExportFromTheMenuTakesEachRowsOwnLinkInTheELibraries()
         ChooseSection("Электронная библиотека фентези")
-        Assert.That(ExportAsOpened(Main.ЭкспортСсылокToolStripMenuItem), Iz.EqualTo({" Открыть файл?|Экспорт ссылок успешно завершен!"}.Concat(Enumerable.Range(1, 4).Select(Function(n) "http://library.example/fentezi/" & n & ".zip"))))
+        Assert.That(ExportAsOpened(Main.ЭкспортСсылокToolStripMenuItem), Iz.EqualTo(Enumerable.Range(1, 4).Select(Function(n) "http://library.example/fentezi/" & n & ".zip")))
+        Assert.That(Ui.Said.Single(), Does.StartWith(" Открыть файл?|Экспорт ссылок успешно завершен!"))
         ChooseSection("Дополнительно книги")
         Ui.Answer(DialogResult.No)
         Main.ЭкспортСсылокToolStripMenuItem.PerformClick()

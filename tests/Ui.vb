@@ -40,14 +40,19 @@ Friend Module Ui
                     controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(reply)
                     controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                 Else
-                    Dim text As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    Said.Add(form.Text & "|" & If(text Is Nothing, "", CStr(text.GetValue(form))))
+                    Said.Add(Question(form))
                     form.DialogResult = CType(reply, DialogResult)
                 End If
                 Return
             End If
         Next
     End Sub
+
+    ''' <summary>What a message box asks: its caption, a "|" and its text.</summary>
+    Public Function Question(ByVal form As Form) As String
+        Dim text As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return form.Text & "|" & If(text Is Nothing, "", CStr(text.GetValue(form)))
+    End Function
 
     ''' <summary>Pumps the message loop until the condition holds, failing after the timeout.</summary>
     Public Sub WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
