@@ -1,9 +1,5 @@
-Imports System.Runtime.InteropServices.Marshal
-Imports System.Security.AccessControl
 Imports System.Net
-Imports System.Runtime.InteropServices
 Imports System.IO
-Imports Pantheon.Software.Core
 
 ''' <summary>
 ''' MDI main window. It lists one catalogue section at a time in DataGridView1 and downloads the
@@ -18,7 +14,6 @@ Public Class MainForm
     ByVal lpOperation As String, ByVal lpFile As String, _
     ByVal lpParameters As String, ByVal lpDirectory As String, _
     ByVal nShowCmd As Long) As Long
-    Dim ChildForm As New frm_load
     Dim link As String
     Dim filename As String
     Dim isBusy As Boolean
@@ -48,7 +43,7 @@ Public Class MainForm
         ' ProgressPercentage is already 0–100. The search reuses this bar with Maximum set to the
         ' row count, so the range is reset here each time.
         ProgressBar1.Maximum = 100
-        ProgressBar1.Value = CType(e.ProgressPercentage, Integer)
+        ProgressBar1.Value = e.ProgressPercentage
         ' Sizes are shown in whole kilobytes, rounded down by Int: 1,572,864 bytes reads "1536
         ' Кб.". When the server sends no length, TotalBytesToReceive is -1, and Int rounds -1/1024
         ' down to -1.
@@ -373,10 +368,9 @@ Public Class MainForm
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
         Else
             ' Index 2 of every ordinary section holds a link template in its Данные cell. "№" is
-            ' replaced with the current row's 1-based number. The + here adds numbers: with one
-            ' Integer operand, VB converts the string "1" to a number. So row index 4 gives "5",
-            ' not "41". The section needs at least three rows.
-            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+            ' replaced with the current row's 1-based number, so row index 4 gives "5". The section
+            ' needs at least three rows.
+            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
             ' The first three characters of the title are dropped and ".rar" is appended, so "xy
             ' Name" becomes "Name.rar". A title shorter than three characters makes Remove throw.
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
@@ -387,7 +381,7 @@ Public Class MainForm
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
 
             Else
-                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
             End If
             If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
@@ -419,14 +413,13 @@ Public Class MainForm
                             Dim UserPort As Integer
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
-                            Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            UserPort = CType(frmProxy.TextBox2.Text, Integer)
+                            Dim userProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
                             ' WebClient.Proxy keeps this proxy after the download ends. Later
                             ' calls on the same WebClient use it too: the update and banner checks
                             ' in Timer2_Tick, until a download made with the checkbox off drops it.
-                            WebClient.Proxy = IE_PROXY
+                            WebClient.Proxy = userProxy
                             WebClient.Proxy.Credentials = UserNameInfo
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
@@ -498,8 +491,8 @@ Public Class MainForm
 
     End Sub
     Private count As Integer
-    Private value As String
-    Private value2 As String
+    Private title As String
+    Private searchText As String
     Private itog As Integer
     ''' <summary>
     ''' Filters rows by a case-insensitive substring match of the search text against the title
@@ -522,14 +515,14 @@ Public Class MainForm
             ' An exception anywhere in this loop jumps to the Catch. Rows already processed keep
             ' their new visibility; the rest keep their old visibility.
             For count = 0 To DataGridView1.Rows.Count - 1
-                value = Me.DataGridView1.Rows(count).Cells(1).Value.ToString.ToLower
-                value2 = Me.txtSearch.Text.ToLower
-                If value.Contains(value2) Then
+                title = Me.DataGridView1.Rows(count).Cells(1).Value.ToString.ToLower
+                searchText = Me.txtSearch.Text.ToLower
+                If title.Contains(searchText) Then
                     DataGridView1.Rows(count).Visible = True
                     ' A bound grid can't hide the row at the currency position, so the position
                     ' follows the matches; with no match the last row keeps it and stays shown.
                     DataDataSetBindingSource.Position = count
-                    If value.Contains(value2) Then
+                    If title.Contains(searchText) Then
                         itog = 1
                     Else
                         itog = -1
@@ -738,7 +731,6 @@ L0:
         frmNew.MdiParent = Me
         frmNew.Show()
     End Sub
-    Private iproxy As System.Net.IWebProxy
     Private zapis As Integer
     ''' <summary>
     ''' End stops the process at once, without raising FormClosing or disposing forms.
@@ -771,13 +763,13 @@ L0:
                     If Me.ToolStripComboBox1.Text = "Электронная библиотека фантастики" Then
                         str = CStr(DataGridView1.Rows(i).Cells("Column1").Value())
                     Else
-                        str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1.ToString))
+                        str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1).ToString)
                         If Me.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
                             ' Cells(0) is the hidden Данные column, the same cell the
                             ' science-fiction branch reads by name.
                             str = CStr(DataGridView1.Rows(i).Cells(0).Value())
                         Else
-                            str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1.ToString))
+                            str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1).ToString)
                         End If
                         If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
                             ' Cells(1) is Название, so the link is built from the full title, as
@@ -813,14 +805,14 @@ L0:
             link = CStr(Me.DataGridView1.CurrentRow.Cells("Column1").Value())
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
         Else
-            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
             If Me.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
                 link = CStr(Me.DataGridView1.CurrentRow.Cells("Column1").Value())
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
 
             Else
-                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
             End If
             If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
@@ -842,11 +834,10 @@ L0:
                             Dim UserPort As Integer
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
-                            Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            UserPort = CType(frmProxy.TextBox2.Text, Integer)
+                            Dim userProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
-                            WebClient.Proxy = IE_PROXY
+                            WebClient.Proxy = userProxy
                             WebClient.Proxy.Credentials = UserNameInfo
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
@@ -926,11 +917,11 @@ L0:
                     If Me.ToolStripComboBox1.Text = "Электронная библиотека фантастики" Then
                         str = CStr(DataGridView1.Rows(i).Cells("Column1").Value())
                     Else
-                        str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1.ToString))
+                        str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1).ToString)
                         If Me.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
                             str = CStr(DataGridView1.Rows(i).Cells(0).Value())
                         Else
-                            str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1.ToString))
+                            str = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(i).Index + 1).ToString)
                         End If
                         If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
                             str = "http://reader-app.example/booksnew/" + DataGridView1.Rows(i).Cells(1).Value + ".zip"
@@ -971,14 +962,14 @@ L0:
             link = CStr(Me.DataGridView1.CurrentRow.Cells("Column1").Value())
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
         Else
-            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+            link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
             filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
             If Me.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
                 link = CStr(Me.DataGridView1.CurrentRow.Cells("Column1").Value())
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString
 
             Else
-                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1.ToString))
+                link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.CurrentRow.Index + 1).ToString)
                 filename = Me.DataGridView1.CurrentRow.Cells("НазваниеDataGridViewTextBoxColumn").Value.ToString.Remove(0, 3) & ".rar"
             End If
             If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
@@ -1000,11 +991,10 @@ L0:
                             Dim UserPort As Integer
                             UserPort = CType(frmProxy.TextBox2.Text, Integer)
                             Dim UserNameInfo As New System.Net.NetworkCredential
-                            Dim IE_PROXY As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
-                            UserPort = CType(frmProxy.TextBox2.Text, Integer)
+                            Dim userProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, UserPort)
                             UserNameInfo.UserName = frmProxy.txtLogin.Text
                             UserNameInfo.Password = frmProxy.txtPassword.Text
-                            WebClient.Proxy = IE_PROXY
+                            WebClient.Proxy = userProxy
                             WebClient.Proxy.Credentials = UserNameInfo
                             ProgressBar1.Visible = True
                             ProgressBar1.Value = 0
@@ -1106,11 +1096,11 @@ L0:
                 If Me.ToolStripComboBox1.Text = "Электронная библиотека фантастики" Then
                     link = CStr(Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Cells("Column1").Value())
                 Else
-                    link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Index + 1.ToString))
+                    link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Index + 1).ToString)
                     If Me.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
                         link = CStr(Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Cells(0).Value())
                     Else
-                        link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Index + 1.ToString))
+                        link = Me.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Index + 1).ToString)
                     End If
                     If Me.ToolStripComboBox1.Text = "Дополнительно книги" Then
                         link = "http://reader-app.example/booksnew/" + DataGridView1.Rows(Me.DataGridView1.CurrentRow.Index).Cells(1).Value + ".zip"
