@@ -3,22 +3,22 @@ Imports System.IO
 Public Class frmFind
     Dim isBusy As Boolean
     Dim count As Integer
-    Dim value As String
-    Dim value2 As String
+    Dim title As String
+    Dim searchText As String
     Dim index As Integer
-    Dim merow As Integer
+    Dim resultRow As Integer
     Dim delrows As Integer
     Dim delrowsall As Integer
     Dim link As String
     Dim filename As String
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         Me.DataGridView1.Rows.Clear()
-        Me.merow = 0
+        Me.resultRow = 0
         Me.ProgressBar1.Visible = True
         ' Overrides the designer's 270; see the 290 check after the loop.
         Me.ProgressBar1.Maximum = 290
         Me.DataGridView1.Visible = False
-        Dim objMyForm As New frm_load
+        Dim loadForm As New frm_load
         Me.index = 0
         ' SelectedIndex must stay below the combo's item count, so the main form must list at
         ' least 30 sections. ResetBindings makes the bound grid reread its data before its rows
@@ -32,30 +32,30 @@ Public Class frmFind
             MainForm.DataDataSetBindingSource.ResetBindings(True)
             Me.count = 0
             While Me.count <= MainForm.DataGridView1.Rows.Count - 1
-                objMyForm.Label1.Text = "Идет поиск..."
+                loadForm.Label1.Text = "Идет поиск..."
                 Me.Update()
-                Me.value = MainForm.DataGridView1.Rows(Me.count).Cells(1).Value.ToString.ToLower()
-                Me.value2 = Me.txtSearchAll.Text.ToLower()
+                Me.title = MainForm.DataGridView1.Rows(Me.count).Cells(1).Value.ToString.ToLower()
+                Me.searchText = Me.txtSearchAll.Text.ToLower()
                 ' Matching is a case-insensitive substring test on column 1. An empty search text
                 ' matches every row.
-                If Me.value.Contains(Me.value2) Then
+                If Me.title.Contains(Me.searchText) Then
                     DataGridView1.Rows.Add()
-                    DataGridView1.Rows(Me.merow).Cells(1).Value = MainForm.DataGridView1.Rows(Me.count).Cells(1).Value
-                    DataGridView1.Rows(Me.merow).Cells(2).Value = MainForm.DataGridView1.Rows(Me.count).Cells(2).Value
+                    DataGridView1.Rows(Me.resultRow).Cells(1).Value = MainForm.DataGridView1.Rows(Me.count).Cells(1).Value
+                    DataGridView1.Rows(Me.resultRow).Cells(2).Value = MainForm.DataGridView1.Rows(Me.count).Cells(2).Value
                     If MainForm.ToolStripComboBox1.Text = "Электронная библиотека фантастики" Then
-                        DataGridView1.Rows(Me.merow).Cells(0).Value = (MainForm.DataGridView1.Rows(Me.count).Cells("Column1").Value)
+                        DataGridView1.Rows(Me.resultRow).Cells(0).Value = (MainForm.DataGridView1.Rows(Me.count).Cells("Column1").Value)
                     ElseIf MainForm.ToolStripComboBox1.Text = "Электронная библиотека фентези" Then
-                        DataGridView1.Rows(Me.merow).Cells(0).Value = (MainForm.DataGridView1.Rows(Me.count).Cells("Column1").Value)
+                        DataGridView1.Rows(Me.resultRow).Cells(0).Value = (MainForm.DataGridView1.Rows(Me.count).Cells("Column1").Value)
                     Else
                         ' Other sections take row 2's Column1 as a template and replace "№" with
                         ' the 1-based position of the row in its section; count 4 gives "5".
-                        DataGridView1.Rows(Me.merow).Cells(0).Value = (MainForm.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", Me.count + 1.ToString))
+                        DataGridView1.Rows(Me.resultRow).Cells(0).Value = (MainForm.DataGridView1.Rows(2).Cells("Column1").Value.ToString.Replace("№", (Me.count + 1).ToString))
                     End If
                     If MainForm.ToolStripComboBox1.Text = "Дополнительно книги" Then
-                        DataGridView1.Rows(Me.merow).Cells(0).Value = "http://library.example/newitems/" + MainForm.DataGridView1.Rows(Me.count).Cells("НазваниеDataGridViewTextBoxColumn").Value + ".zip"
-                        MsgBox(DataGridView1.Rows(Me.merow).Cells(0).Value)
+                        DataGridView1.Rows(Me.resultRow).Cells(0).Value = "http://library.example/newitems/" + MainForm.DataGridView1.Rows(Me.count).Cells("НазваниеDataGridViewTextBoxColumn").Value + ".zip"
+                        MsgBox(DataGridView1.Rows(Me.resultRow).Cells(0).Value)
                     End If
-                    merow = merow + 1
+                    resultRow = resultRow + 1
                 End If
                 Me.count = Me.count + 1
             End While
@@ -144,7 +144,6 @@ p1:
                             Dim port As Integer = frmProxy.TextBox2.Text
                             Dim credentials As New Net.NetworkCredential
                             Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
-                            port = frmProxy.TextBox2.Text
                             credentials.UserName = frmProxy.txtLogin.Text
                             credentials.Password = frmProxy.txtPassword.Text
                             WebClient.Proxy = myProxy
@@ -322,7 +321,6 @@ p1:
                         Dim port As Integer = frmProxy.TextBox2.Text
                         Dim credentials As New Net.NetworkCredential
                         Dim myProxy As New Net.WebProxy(frmProxy.TextBox1.Text, port)
-                        port = frmProxy.TextBox2.Text
                         credentials.UserName = frmProxy.txtLogin.Text
                         credentials.Password = frmProxy.txtPassword.Text
                         WebClient.Proxy = myProxy
@@ -439,7 +437,6 @@ p1:
             End If
             Dim Links As String = Me.DataGridView1.CurrentRow.Cells("Данные").Value
             Dim File As String = Me.DataGridView1.CurrentRow.Cells("Название").Value
-            File = Me.DataGridView1.CurrentRow.Cells(1).Value
             frmDownloader.FileList.Items.Add(File)
             frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).SubItems.Add(Links)
             frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).SubItems.Add("Ожидание")
@@ -448,16 +445,16 @@ p1:
 
         End Try
 
-        Dim FileDate As StreamReader
+        Dim FileData As StreamReader
         ' Throws if DownloadList.opt does not exist; nothing here catches it.
-        FileDate = New StreamReader(Windows.Forms.Application.StartupPath & "\DownloadList.opt")
-        Dim sFileDate$ = FileDate.ReadToEnd
-        FileDate.Close()
+        FileData = New StreamReader(Windows.Forms.Application.StartupPath & "\DownloadList.opt")
+        Dim sFileData$ = FileData.ReadToEnd
+        FileData.Close()
         Dim Save As IO.StreamWriter
         Save = New IO.StreamWriter(Windows.Forms.Application.StartupPath & "\DownloadList.opt")
         ' Earlier contents are kept. Every item in FileList is then written after them as two
         ' lines, name then link.
-        Save.WriteLine(sFileDate)
+        Save.WriteLine(sFileData)
         Try
             Dim i As Integer = 0
             ' The loop stops once i passes the last item: the out-of-range read throws and the
