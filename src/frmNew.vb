@@ -1,6 +1,6 @@
 Public Class frmNew
 
-    Dim doUpdate, posleUpdate, i As Integer
+    Dim beforeUpdate, afterUpdate, i As Integer
     Dim link, file, valueDB, valueTXT As String
     
     Private Sub frmNew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -37,7 +37,7 @@ Public Class frmNew
     End Sub
 
     Private Sub WCDownloadNew_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WCDownloadNew.DownloadFileCompleted
-        doUpdate = DataGridView1.Rows.Count
+        beforeUpdate = DataGridView1.Rows.Count
         Try
             If e.Error Is Nothing Then
                 ProgressBar1.Visible = False
@@ -46,14 +46,14 @@ Public Class frmNew
                 Shell(Application.StartupPath & "\new.exe", AppWinStyle.Hide, True, -1)
                 StatusLabel.Text = "Загрузка базы..."
                 Me.BooksnewTableAdapter.Fill(Me.NewDataSet.booksnew)
-                posleUpdate = DataGridView1.Rows.Count
+                afterUpdate = DataGridView1.Rows.Count
                 StatusLabel.Text = ""
-                If doUpdate = posleUpdate Then
+                If beforeUpdate = afterUpdate Then
                     MsgBox("Ничего нового не найдено!", MsgBoxStyle.Information, "Завершено!")
                 End If
-                If doUpdate < posleUpdate Then
-                    MsgBox("Загружено новых книг: " & (posleUpdate - doUpdate).ToString & " шт.", MsgBoxStyle.Information, "Завершено!")
-                    For i = 0 To posleUpdate - doUpdate - 1
+                If beforeUpdate < afterUpdate Then
+                    MsgBox("Загружено новых книг: " & (afterUpdate - beforeUpdate).ToString & " шт.", MsgBoxStyle.Information, "Завершено!")
+                    For i = 0 To afterUpdate - beforeUpdate - 1
                         DataGridView1.Rows(i).Cells("НазваниеDataGridViewTextBoxColumn").Style.BackColor = Color.Gold
                     Next
                 End If
@@ -79,10 +79,10 @@ Public Class frmNew
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            Dim strURL As Uri
-            strURL = New Uri("http://catalog-updates.example/new.exe")
+            Dim url As Uri
+            url = New Uri("http://catalog-updates.example/new.exe")
             StatusLabel.Text = "Соединяемся с сервером..."
-            WCDownloadNew.DownloadFileAsync(strURL, Application.StartupPath & "\new.exe")
+            WCDownloadNew.DownloadFileAsync(url, Application.StartupPath & "\new.exe")
         Catch ex As Exception
             StatusLabel.Text = "Не могу соединится с сервером!"
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ошибка!")
@@ -159,20 +159,18 @@ Public Class frmNew
         End If
 
         Dim linksFile As New System.IO.StreamWriter(Application.StartupPath & "\exportlinks.txt")
-        Dim linkK As String
+        Dim rowLink As String
         Dim i As Integer
         Try
             For i = 0 To DataGridView1.Rows.Count
-                linkK = DataGridView1.Rows(i).Cells(1).Value
-                linksFile.WriteLine(linkK)
+                rowLink = DataGridView1.Rows(i).Cells(1).Value
+                linksFile.WriteLine(rowLink)
             Next
         Catch ex As Exception
 
         End Try
         linksFile.Close()
-        Dim msgR As Microsoft.VisualBasic.MsgBoxResult
-        msgR = MsgBox("Экспорт ссылок успешно завершен!" & Chr(13) & Chr(10) & "Файл расположен здесь: " & Application.StartupPath & "\exportlinks.txt", 36, " Открыть файл?")
-        If msgR = MsgBoxResult.Yes Then
+        If MsgBox("Экспорт ссылок успешно завершен!" & vbCrLf & "Файл расположен здесь: " & Application.StartupPath & "\exportlinks.txt", MsgBoxStyle.YesNo + MsgBoxStyle.Question, " Открыть файл?") = MsgBoxResult.Yes Then
             Process.Start(Application.StartupPath & "\exportlinks.txt")
         End If
     End Sub
@@ -191,10 +189,10 @@ Public Class frmNew
                 Exit Try
             End If
 
-            Dim linkL As String = DataGridView1.CurrentRow.Cells(1).Value
+            Dim rowLink As String = DataGridView1.CurrentRow.Cells(1).Value
             Dim FN As String = DataGridView1.CurrentRow.Cells(2).Value
             frmDownloader.FileList.Items.Add(FN)
-            frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).SubItems.Add(linkL)
+            frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).SubItems.Add(rowLink)
             frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).SubItems.Add("Ожидание")
             frmDownloader.FileList.Items(frmDownloader.FileList.Items.Count - 1).StateImageIndex = 0
         Catch ex As Exception
