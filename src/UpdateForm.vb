@@ -5,28 +5,26 @@ Public Class UpdateForm
         If WebClient1.IsBusy Then Exit Sub
         Try
             If frmProxy.CheckBox1.Checked = False Then
-                Dim isAsysnCall As Boolean
                 Dim strAddress As String
                 Dim WebPath As String
                 Label1.Text = "Поиск сервера..."
                 strAddress = "http://updates.example/update.ini"
 
                 WebPath = "http://updates.example/setup.exe"
-                Dim Str2 As String
-                Str2 = WebClient1.DownloadString(strAddress)
+                Dim updateText As String
+                updateText = WebClient1.DownloadString(strAddress)
                 Me.Enabled = True
-                If Str2 = "" Then
+                If updateText = "" Then
                     MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
                     Exit Sub
                 End If
 
                 Dim url As New Uri(WebPath)
                 Label1.Text = "Запрос потверждения!"
-                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                If MsgBox(updateText, MsgBoxStyle.YesNo, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
                         WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
-                        isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
                         MessageBox.Show(urlFormatEx.Message, "Ошибка!")
@@ -39,35 +37,32 @@ Public Class UpdateForm
             End If
 
             If frmProxy.CheckBox1.Checked = True Then
-                Dim isAsysnCall As Boolean
                 Dim strAddress As String
                 Dim WebPath As String
                 Label1.Text = "Поиск сервера..."
                 strAddress = "http://updates.example/update.ini"
 
                 WebPath = "http://updates.example/setup.exe"
-                Dim Str2 As String
+                Dim updateText As String
                 Dim PORTINT = CInt(frmProxy.TextBox2.Text)
                 Dim wCred As New System.Net.NetworkCredential
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
-                Dim sPORT = CInt(frmProxy.TextBox2.Text)
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text
                 WebClient1.Proxy = wProxy
                 WebClient1.Proxy.Credentials = wCred
-                Str2 = WebClient1.DownloadString(strAddress)
-                If Str2 = "" Then
+                updateText = WebClient1.DownloadString(strAddress)
+                If updateText = "" Then
                     MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
                     Exit Sub
                 End If
 
                 Dim url As New Uri(WebPath)
                 Label1.Text = "Запрос потверждения!"
-                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                If MsgBox(updateText, MsgBoxStyle.YesNo, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
                         WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
-                        isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
                         MessageBox.Show(urlFormatEx.Message, "Ошибка!")
@@ -100,13 +95,13 @@ Public Class UpdateForm
     Private Sub WebClient1_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WebClient1.DownloadProgressChanged
         Button1.Enabled = False
         ProgressBar1.Value = e.ProgressPercentage
-        Dim byteNow As Double
-        byteNow = Int(e.BytesReceived / 1024)
-        Dim byteTotal As Double
+        Dim kbReceived As Double
+        kbReceived = Int(e.BytesReceived / 1024)
+        Dim kbTotal As Double
 
-        byteTotal = Int(e.TotalBytesToReceive / 1024)
+        kbTotal = Int(e.TotalBytesToReceive / 1024)
 
-        lbStatus.Text = "Идет загрузка программы ждите... Загружено " & byteNow.ToString & " Кб. из " & byteTotal.ToString & " Кб."
+        lbStatus.Text = "Идет загрузка программы ждите... Загружено " & kbReceived.ToString & " Кб. из " & kbTotal.ToString & " Кб."
 
         Me.Text = "Состояние загрузки: " & e.ProgressPercentage.ToString & "%"
     End Sub
@@ -119,28 +114,26 @@ Public Class UpdateForm
     Private Sub UpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             If frmProxy.CheckBox1.Checked = False Then
-                Dim isAsysnCall As Boolean
                 Dim strAddress As String
                 Dim WebPath As String
                 Label1.Text = "Поиск сервера..."
                 strAddress = "http://updates.example/update.ini"
 
                 WebPath = "http://updates.example/setup.exe"
-                Dim Str2 As String
-                Str2 = WebClient1.DownloadString(strAddress)
+                Dim updateText As String
+                updateText = WebClient1.DownloadString(strAddress)
                 Me.Enabled = True
-                If Str2 = "" Then
+                If updateText = "" Then
                     MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
                     Exit Sub
                 End If
 
                 Dim url As New Uri(WebPath)
                 Label1.Text = "Запрос потверждения!"
-                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                If MsgBox(updateText, MsgBoxStyle.YesNo, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
                         WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
-                        isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
                         MessageBox.Show(urlFormatEx.Message, "Ошибка!")
@@ -153,35 +146,32 @@ Public Class UpdateForm
             End If
 
             If frmProxy.CheckBox1.Checked = True Then
-                Dim isAsysnCall As Boolean
                 Dim strAddress As String
                 Dim WebPath As String
                 Label1.Text = "Поиск сервера..."
                 strAddress = "http://updates.example/update.ini"
 
                 WebPath = "http://updates.example/setup.exe"
-                Dim Str2 As String
+                Dim updateText As String
                 Dim PORTINT = CInt(frmProxy.TextBox2.Text)
                 Dim wCred As New System.Net.NetworkCredential
                 Dim wProxy As New System.Net.WebProxy(frmProxy.TextBox1.Text, PORTINT)
-                Dim sPORT = CInt(frmProxy.TextBox2.Text)
                 wCred.UserName = frmProxy.txtLogin.Text
                 wCred.Password = frmProxy.txtPassword.Text
                 WebClient1.Proxy = wProxy
                 WebClient1.Proxy.Credentials = wCred
-                Str2 = WebClient1.DownloadString(strAddress)
-                If Str2 = "" Then
+                updateText = WebClient1.DownloadString(strAddress)
+                If updateText = "" Then
                     MsgBox("Обновлений нет", MsgBoxStyle.Information, "Информация.")
                     Exit Sub
                 End If
 
                 Dim url As New Uri(WebPath)
                 Label1.Text = "Запрос потверждения!"
-                If MsgBox(Str2, 4, "Загрузить обновления?") = vbYes Then
+                If MsgBox(updateText, MsgBoxStyle.YesNo, "Загрузить обновления?") = vbYes Then
                     Label1.Text = "Соединение с сервером..."
                     Try
                         WebClient1.DownloadFileAsync(url, Application.StartupPath & "\gallerensetup.exe")
-                        isAsysnCall = True
                         Label1.Text = "Идет загрузка... ждите..."
                     Catch urlFormatEx As UriFormatException
                         MessageBox.Show(urlFormatEx.Message, "Ошибка!")

@@ -14,8 +14,8 @@ Public Class banner
             Dim f As New frm_load
             f.MdiParent = Me
             f.Show()
-            Dim banner As Uri = New Uri("http://banner-host.example/banner.txt")
-            WebBrowser2.Url = banner
+            Dim bannerUri As Uri = New Uri("http://banner-host.example/banner.txt")
+            WebBrowser2.Url = bannerUri
         End If
     End Sub
     Private Sub WebBrowser2_DocumentCompleted1(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser2.DocumentCompleted
