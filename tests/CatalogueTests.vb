@@ -1,4 +1,4 @@
-''' <summary>Issue: the catalogue sections load, search, export and copy links (MainForm).</summary>
+''' <summary>The catalogue sections load, search, export and copy links (MainForm).</summary>
 Public Class CatalogueTests
     Inherits FormsTest
 

@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.Net.Sockets
 
-''' <summary>Issue: books download directly, through the proxy, and through the download queue.</summary>
+''' <summary>Books download directly, through the proxy, and through the download queue.</summary>
 Public Class DownloadTests
     Inherits FormsTest
 

@@ -1,4 +1,4 @@
-''' <summary>Issue: the search across all sections (frmFind).</summary>
+''' <summary>The search across all sections (frmFind).</summary>
 Public Class FindTests
     Inherits FormsTest
 

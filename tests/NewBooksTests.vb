@@ -1,4 +1,4 @@
-''' <summary>Issue: new books (frmNew and new.db) and the archive that brings more.</summary>
+''' <summary>New books (frmNew and new.db) and the archive that brings more.</summary>
 Public Class NewBooksTests
     Inherits FormsTest
 

@@ -1,4 +1,4 @@
-''' <summary>Issue: the download queue (DownloadList.opt and "Мои загрузки", frmDownloader).</summary>
+''' <summary>The download queue (DownloadList.opt and "Мои загрузки", frmDownloader).</summary>
 Public Class QueueTests
     Inherits FormsTest
 

@@ -1,4 +1,4 @@
-''' <summary>Issue: proxy settings, About, registration and "Еще библиотеки".</summary>
+''' <summary>Proxy settings, About, registration and "Еще библиотеки".</summary>
 Public Class SettingsTests
     Inherits FormsTest
 

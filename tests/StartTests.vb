@@ -1,4 +1,4 @@
-''' <summary>Issue: GalleRen starts as a user starts it, and "Выход" ends it.</summary>
+''' <summary>GalleRen starts as a user starts it, and "Выход" ends it.</summary>
 Public Class StartTests
 
     <Test()> Public Sub BannerLeadsToTheMainWindowAndExitEndsTheProgram()

@@ -1,4 +1,4 @@
-''' <summary>Issue: updates, the banner button, new books and the programs GalleRen starts.</summary>
+''' <summary>Updates, the banner button, new books and the programs GalleRen starts.</summary>
 Public Class UpdateTests
     Inherits FormsTest
 
